@@ -8,24 +8,6 @@ Partial Public Class DataSet_FJ
     Partial Public Class Table_PhotoDataTable
         Inherits Global.System.Data.TypedTableBase(Of Table_PhotoRow)
         
-        Private columnID1 As Global.System.Data.DataColumn
-        
-        Private columnID2 As Global.System.Data.DataColumn
-        
-        Private columnParentID As Global.System.Data.DataColumn
-        
-        Private columnLine As Global.System.Data.DataColumn
-        
-        Private columnKubun As Global.System.Data.DataColumn
-        
-        Private columnMeisyo As Global.System.Data.DataColumn
-        
-        Private columnPath As Global.System.Data.DataColumn
-        
-        Private columnDataName As Global.System.Data.DataColumn
-        
-        Private columnDataValue As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function FindByID1(ByVal ID1 As Integer) As Table_PhotoRow

@@ -8,8 +8,6 @@ Partial Public Class DataSet_G2
     Partial Public Class t_0000Row
         Inherits Global.System.Data.DataRow
         
-        Private tablet_0000 As t_0000DataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property int002() As Integer

@@ -5,30 +5,6 @@ Partial Public Class DataSet_G2
     Partial Public Class t_0000DataTable
         Inherits Global.System.Data.TypedTableBase(Of t_0000Row)
         
-        Private columnvchlock As Global.System.Data.DataColumn
-        
-        Private columntin000 As Global.System.Data.DataColumn
-        
-        Private columnint000 As Global.System.Data.DataColumn
-        
-        Private columnint001 As Global.System.Data.DataColumn
-        
-        Private columnint002 As Global.System.Data.DataColumn
-        
-        Private columnvch010 As Global.System.Data.DataColumn
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event t_0000RowChanging As t_0000RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event t_0000RowChanged As t_0000RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event t_0000RowDeleting As t_0000RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event t_0000RowDeleted As t_0000RowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property tin000Column() As Global.System.Data.DataColumn

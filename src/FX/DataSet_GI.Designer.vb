@@ -8,30 +8,6 @@ Partial Public Class DataSet_GI
     Partial Public Class T090DataTable
         Inherits Global.System.Data.TypedTableBase(Of T090Row)
         
-        Private columnB000 As Global.System.Data.DataColumn
-        
-        Private columnL000 As Global.System.Data.DataColumn
-        
-        Private columnL001 As Global.System.Data.DataColumn
-        
-        Private columnL002 As Global.System.Data.DataColumn
-        
-        Private columnL003 As Global.System.Data.DataColumn
-        
-        Private columnL004 As Global.System.Data.DataColumn
-        
-        Private columnA006 As Global.System.Data.DataColumn
-        
-        Private columnA007 As Global.System.Data.DataColumn
-        
-        Private columnA008 As Global.System.Data.DataColumn
-        
-        Private columnL010 As Global.System.Data.DataColumn
-        
-        Private columnM010 As Global.System.Data.DataColumn
-        
-        Private columnM900 As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property L002Column() As Global.System.Data.DataColumn
@@ -120,18 +96,6 @@ Partial Public Class DataSet_GI
                 Return CType(Me.Rows(index),T090Row)
             End Get
         End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event T090RowChanging As T090RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event T090RowChanged As T090RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event T090RowDeleting As T090RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event T090RowDeleted As T090RowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -1,14 +1,14 @@
 Option Strict Off
 Option Explicit On
 
-Namespace LORSANIA
+Namespace FX
 Partial Public Class DataSet_FJ
     Inherits Global.System.Data.DataSet
     
     Partial Public Class PHOTOTRow
         Inherits Global.System.Data.DataRow
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol17() As String
             Get
@@ -23,7 +23,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol18() As String
             Get
@@ -38,7 +38,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol19() As String
             Get
@@ -53,7 +53,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol20() As String
             Get
@@ -68,7 +68,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol21() As String
             Get
@@ -83,7 +83,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol22() As String
             Get
@@ -98,7 +98,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol23() As String
             Get
@@ -113,7 +113,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol24() As String
             Get
@@ -128,7 +128,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol25() As String
             Get
@@ -143,7 +143,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol26() As String
             Get
@@ -158,7 +158,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol27() As String
             Get
@@ -173,7 +173,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol28() As String
             Get
@@ -188,7 +188,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol29() As String
             Get
@@ -203,7 +203,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol30() As String
             Get
@@ -218,7 +218,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol31() As String
             Get
@@ -233,7 +233,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol32() As String
             Get
@@ -248,7 +248,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol33() As String
             Get
@@ -263,7 +263,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol34() As String
             Get
@@ -278,7 +278,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol35() As String
             Get
@@ -293,7 +293,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol36() As String
             Get
@@ -308,7 +308,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol37() As String
             Get
@@ -323,7 +323,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol38() As String
             Get
@@ -338,7 +338,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol39() As String
             Get
@@ -353,7 +353,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PCol40() As String
             Get
@@ -368,7 +368,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NewPageFlg() As String
             Get
@@ -383,7 +383,7 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property DaihyoFlg() As Integer
             Get
@@ -398,187 +398,187 @@ Partial Public Class DataSet_FJ
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsFolderNoNull() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.FolderNoColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetFolderNoNull()
             Me(Me.tablePHOTOT.FolderNoColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsPrintFlgNull() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.PrintFlgColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetPrintFlgNull()
             Me(Me.tablePHOTOT.PrintFlgColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsNohinFlgNull() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.NohinFlgColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetNohinFlgNull()
             Me(Me.tablePHOTOT.NohinFlgColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsDigestFlgNull() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.DigestFlgColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetDigestFlgNull()
             Me(Me.tablePHOTOT.DigestFlgColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsPListNoNull() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.PListNoColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetPListNoNull()
             Me(Me.tablePHOTOT.PListNoColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsPhotoFileNameNull() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.PhotoFileNameColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetPhotoFileNameNull()
             Me(Me.tablePHOTOT.PhotoFileNameColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsPCol1Null() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.PCol1Column)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetPCol1Null()
             Me(Me.tablePHOTOT.PCol1Column) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsPCol2Null() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.PCol2Column)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetPCol2Null()
             Me(Me.tablePHOTOT.PCol2Column) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsPCol3Null() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.PCol3Column)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetPCol3Null()
             Me(Me.tablePHOTOT.PCol3Column) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsPCol4Null() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.PCol4Column)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetPCol4Null()
             Me(Me.tablePHOTOT.PCol4Column) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsPCol5Null() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.PCol5Column)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetPCol5Null()
             Me(Me.tablePHOTOT.PCol5Column) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsPCol6Null() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.PCol6Column)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetPCol6Null()
             Me(Me.tablePHOTOT.PCol6Column) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsPCol7Null() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.PCol7Column)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetPCol7Null()
             Me(Me.tablePHOTOT.PCol7Column) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsPCol8Null() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.PCol8Column)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetPCol8Null()
             Me(Me.tablePHOTOT.PCol8Column) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsPCol9Null() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.PCol9Column)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetPCol9Null()
             Me(Me.tablePHOTOT.PCol9Column) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsPCol10Null() As Boolean
             Return Me.IsNull(Me.tablePHOTOT.PCol10Column)

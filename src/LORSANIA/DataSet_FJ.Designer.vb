@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace LORSANIA
+Namespace FX
 Partial Public Class DataSet_FJ
     Inherits Global.System.Data.DataSet
     

@@ -1,11 +1,9 @@
-Namespace LORSANIA
+Namespace FX
 Partial Public Class DataSet_GI
     Inherits Global.System.Data.DataSet
     
     Partial Public Class Table_kaisoumeisaiRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableTable_kaisoumeisai As Table_kaisoumeisaiDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace LORSANIA
+Namespace FX
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>

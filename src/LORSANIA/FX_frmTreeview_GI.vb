@@ -1,7 +1,7 @@
 Imports SkClasses.Win.SkWinControls
 Imports SkClasses.Common
 
-Namespace LORSANIA
+Namespace FX
 ''' <summary>
 ''' TreeView_GI. FXフォーム用.
 ''' </summary>

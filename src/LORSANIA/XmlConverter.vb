@@ -4,7 +4,7 @@ Imports System.Xml
 Imports System.Xml.Linq
 Imports System.Text
 
-Namespace LORSANIA
+Namespace FX
 ''' <summary>
 ''' Converts the tables of a DataSet into one XDocument, following a mapping definition read from an
 ''' embedded resource. DataToXML sets up the shared fields that the protected helpers read, so those

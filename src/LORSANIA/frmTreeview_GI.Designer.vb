@@ -1,7 +1,7 @@
-Namespace LORSANIA
+Namespace FX
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmTreeview_GI
-    Inherits LORSANIA.frmTreeview
+    Inherits FX.frmTreeview
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     <System.Diagnostics.DebuggerNonUserCode()> _

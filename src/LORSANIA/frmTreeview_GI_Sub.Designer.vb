@@ -1,4 +1,4 @@
-Namespace LORSANIA
+Namespace FX
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmTreeview_GI_Sub
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,4 @@
-Namespace LORSANIA
+Namespace FX
 ''' <summary>
 ''' A dialog that gathers estimate-selection settings. The caller fills it through properties before
 ''' showing it: the project name, the estimate number, the tree depth, the two option flags, the

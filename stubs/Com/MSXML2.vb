@@ -1,0 +1,22 @@
+' Stand-in for the COM class MSXML2.DOMDocument (msxml), which this machine lacks:
+' load(path) and the loaded document's XML text, on System.Xml.
+Namespace MSXML2
+    Public Class DOMDocument
+        Private ReadOnly _document As New System.Xml.XmlDocument
+
+        Public Function load(ByVal xmlSource As Object) As Boolean
+            Try
+                _document.Load(CStr(xmlSource))
+                Return True
+            Catch ex As System.Xml.XmlException
+                Return False
+            End Try
+        End Function
+
+        Public ReadOnly Property xml As String
+            Get
+                Return _document.OuterXml
+            End Get
+        End Property
+    End Class
+End Namespace

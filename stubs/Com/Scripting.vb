@@ -1,0 +1,39 @@
+' Stand-in for the COM class Scripting.Dictionary (scrrun.dll), which this machine lacks:
+' the members FX and its callers use, kept in insertion order as the COM class does.
+Namespace Scripting
+    Public Class Dictionary
+        Private ReadOnly _keys As New System.Collections.Generic.List(Of Object)
+        Private ReadOnly _items As New System.Collections.Generic.Dictionary(Of Object, Object)
+
+        Public Sub Add(ByVal Key As Object, ByVal Item As Object)
+            _items.Add(Key, Item)
+            _keys.Add(Key)
+        End Sub
+
+        Default Public Property Item(ByVal Key As Object) As Object
+            Get
+                Dim value As Object = Nothing
+                _items.TryGetValue(Key, value)
+                Return value
+            End Get
+            Set(ByVal value As Object)
+                If Not _items.ContainsKey(Key) Then _keys.Add(Key)
+                _items(Key) = value
+            End Set
+        End Property
+
+        Public Function Exists(ByVal Key As Object) As Boolean
+            Return _items.ContainsKey(Key)
+        End Function
+
+        Public Function Keys() As Object()
+            Return _keys.ToArray()
+        End Function
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return _keys.Count
+            End Get
+        End Property
+    End Class
+End Namespace
