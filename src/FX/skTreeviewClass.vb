@@ -503,7 +503,7 @@ Public Class skTreeviewClass
 
         Dim sksd As New SkStringData
 
-        Dim fi As New SkFile.SkFile
+        Dim fi As New SkClasses.Common.SkFile.SkFile
         Dim csv As String = ""
         Dim strArray() As String
         Dim strArray2() As String
