@@ -1,0 +1,82 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports FX
+
+Public Class FrmTreeviewTests
+
+    ''' <summary>Folders A (1 > 2) and B (1 > 3) under A's child: A holds apple, banana; B holds cherry.</summary>
+    Private Shared Function Table() As DataTable
+        Dim dt As New DataTable
+        dt.Columns.Add("ParentID", GetType(Integer))
+        dt.Columns.Add("ID1", GetType(Integer))
+        dt.Columns.Add("Line", GetType(Integer))
+        dt.Columns.Add("Kubun", GetType(Integer))
+        dt.Columns.Add("NodeName", GetType(String))
+        dt.Columns.Add("Title", GetType(String))
+        dt.Rows.Add(1, 2, 1, 0, "A", Nothing)
+        dt.Rows.Add(2, 3, 1, 0, "B", Nothing)
+        dt.Rows.Add(2, 10, 2, 1, Nothing, "banana")
+        dt.Rows.Add(2, 11, 1, 1, Nothing, "apple")
+        dt.Rows.Add(3, 12, 1, 1, Nothing, "cherry")
+        Return dt
+    End Function
+
+    Private Shared Function Titles(ByVal form As frmTreeview) As String()
+        Return CType(form.DataGridView1.DataSource, DataTable).AsEnumerable().Select(Function(r) r("Title").ToString()).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Main_ShowsTheTreeAndTheSelectedFoldersRows()
+        Using form As New frmTreeview
+            form.main(Table())
+
+            Assert.Equal("A", form.TreeView1.Nodes(0).Text)
+            Assert.Equal("B", form.TreeView1.Nodes(0).Nodes(0).Text)
+            form.TreeView1.SelectedNode = form.TreeView1.Nodes(0)
+            Assert.Equal({"apple", "banana"}, Titles(form))
+
+            form.cbxSeparater.Text = "ノード名"
+            form.chxTaisyo.Checked = True
+            Assert.Equal({"---->A", "apple", "banana", "---->B", "cherry"}, Titles(form))
+
+            form.cbxSeparater.Text = "なし"
+            Assert.Equal({"apple", "banana", "cherry"}, Titles(form))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Search_KeepsOnlyMatchingRows()
+        Using form As New frmTreeview
+            form.main(Table())
+            form.TreeView1.SelectedNode = form.TreeView1.Nodes(0)
+            form.DataGridView1.CurrentCell = form.DataGridView1.Rows(0).Cells("Title")
+
+            Dim strip = CType(GetType(frmTreeview).GetField("ContextMenuStripGRVKensaku", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), ContextMenuStrip)
+            Dim box = CType(strip.Items(0), ToolStripTextBox)
+            box.Text = "nan"
+            GetType(ToolStripTextBox).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+
+            Assert.Equal({"banana"}, Titles(form))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ScreenSettings_InitialiseRestoresTheSavedStartingState()
+        Dim ds As DataSet = Nothing
+        Assert.True(New DataOperator_G2().DataSelectGet(ds, G2Database.Create()))
+        Using form As New frmTreeview_G2 With {.TreeDataSet = ds}
+            form.Show()
+            Dim settings = CType(form.ContextMenuStrip.Items("画面設定"), ToolStripMenuItem)
+            form.TreeView1.SelectedNode = form.TreeView1.Nodes(0)
+            form.Size = New Drawing.Size(640, 420)
+            settings.DropDownItems("初期値保存").PerformClick()
+
+            form.TreeView1.SelectedNode = form.TreeView1.Nodes(0).Nodes(0)
+            form.Size = New Drawing.Size(700, 500)
+            settings.DropDownItems("初期化").PerformClick()
+
+            Assert.Same(form.TreeView1.Nodes(0), form.TreeView1.SelectedNode)
+            Assert.Equal(New Drawing.Size(640, 420), form.Size)
+        End Using
+    End Sub
+End Class
