@@ -16,6 +16,7 @@ Module Program
         Dim dataOperator As FX.DataOperator
         Select Case args(0).ToUpperInvariant()
             Case "G2" : dataOperator = New FX.DataOperator_G2()
+            Case "GI" : dataOperator = New FX.DataOperator_GI()
             Case Else
                 Console.Error.WriteLine("unknown system ID: " & args(0))
                 Return 2

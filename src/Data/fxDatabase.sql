@@ -24,3 +24,11 @@ INSERT INTO T_GridRetuTeigi VALUES
     ('FX', 'frmTreeview_G2.vb', 't_0032_dat003', '更新日', 90, 6, 1),
     ('FX', 'frmTreeview_G2.vb', 'ID1', 'ID1', 50, 7, 0),
     ('FX', 'frmTreeview_G2.vb', 'ParentID', 'ParentID', 50, 8, 0);
+
+-- 設計書選択 (frmTreeview_GI): the design books of Table_KaisouKihon.
+INSERT INTO T_GridRetuTeigi VALUES
+    ('LORSANIA', 'frmTreeview_GI.vb', 'T030_L000', '工事No', 60, 0, 1),
+    ('LORSANIA', 'frmTreeview_GI.vb', 'T030_A021', '工事名', 200, 1, 1),
+    ('LORSANIA', 'frmTreeview_GI.vb', 'T030_A022', '工事名2', 160, 2, 1),
+    ('LORSANIA', 'frmTreeview_GI.vb', 'T090_M010', 'フォルダー', 120, 3, 1),
+    ('LORSANIA', 'frmTreeview_GI.vb', 'Kubun', 'Kubun', 40, 4, 0);

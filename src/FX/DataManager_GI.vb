@@ -130,8 +130,7 @@ Partial Public Class DataManager_GI
     Public Overrides Function DataRead(ByRef ds As System.Data.DataSet, ByRef dicPrm As Dictionary(Of String, Object)) As Boolean
         Dim IsRead As Boolean = False
         Try
-            ' Missing keys fall back to 0, 0 and the current time; the values are kept in fields,
-            ' and DataReadCheck later compares against the stored 作成日.
+            ' Missing keys fall back to 0, 0 and the current time; the values are kept in fields.
             int_DataID = cls_DicSyori.ValueGet(dicPrm, "工事No", GetType(Integer), 0)
             int_SekisanID = cls_DicSyori.ValueGet(dicPrm, "積算No", GetType(Integer), 0)
             dat_DataSakusei = cls_DicSyori.ValueGet(dicPrm, "作成日", GetType(Date), Now())
@@ -162,6 +161,8 @@ Partial Public Class DataManager_GI
             Dim ID2 As Integer
             ID1 = cls_DicSyori.ValueGet(dic, "工事No", 0)
             ID2 = cls_DicSyori.ValueGet(dic, "積算No", 0)
+            ' DataGet checks before it reads, so the 作成日 to compare comes from the dictionary.
+            Me.dat_DataSakusei = cls_DicSyori.ValueGet(dic, "作成日", GetType(Date), Me.dat_DataSakusei)
 
             tmpTbl = Me.ta_T031.GetDataByID(ID1, ID2)
 

@@ -235,9 +235,8 @@ Public Class frmTreeview_GI_Sub
     End Sub
 
     Private Sub _ImNumber_0_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _ImNumber_0.ValueChanged
-        ' Late-bound: the spinner's Decimal value is converted to Integer? through the Level
-        ' setter.
-        Level = sender.Value
+        ' Late-bound: the spinner's Decimal value is converted to Integer for the Level setter.
+        Level = CInt(sender.Value)
     End Sub
 
     Private Sub _Check_0_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Check_0.CheckedChanged
