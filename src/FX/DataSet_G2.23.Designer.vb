@@ -4,6 +4,7 @@ Option Explicit On
 
 Namespace FX
 Partial Public Class DataSet_G2
+    Inherits Global.System.Data.DataSet
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub t_0000RowChangeEventHandler(ByVal sender As Object, ByVal e As t_0000RowChangeEvent)

@@ -4,6 +4,7 @@ Option Explicit On
 
 Namespace FX
 Partial Public Class DataSet_GI
+    Inherits Global.System.Data.DataSet
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub T090RowChangeEventHandler(ByVal sender As Object, ByVal e As T090RowChangeEvent)

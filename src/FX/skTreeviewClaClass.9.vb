@@ -18,7 +18,7 @@ Partial Public Class skTreeviewClaClass
     ''' <param name="dt"></param>
     ''' <param name="intID1"></param>
     ''' <remarks></remarks>
-    Private Sub TVChktodataTablMake(ByVal nodX As TreeNode, ByRef dt As Table_PhotoDataTable, ByRef intID1 As Integer)
+    Private Sub TVChktodataTablMake(ByVal nodX As TreeNode, ByRef dt As DataSet_FJ.Table_PhotoDataTable, ByRef intID1 As Integer)
 
         Dim dt1 As New DataManager_FJ
         Dim dtBun As New DataManager_FI

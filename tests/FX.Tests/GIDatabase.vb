@@ -29,9 +29,9 @@ Friend Module GIDatabase
         End Select
     End Function
 
-    Private Function Create(ByVal tables As String(), ByVal sql As String()) As String
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "gi_" & Guid.NewGuid().ToString("N") & ".mdb")
-        Dim schema As New DataSet_GI
+    ''' <summary>A SQLite file at path with the tables of the typed DataSet schema named in tables, and the rows of sql.</summary>
+    Friend Function Create(ByVal schema As DataSet, ByVal tables As String(), ByVal sql As String(), Optional ByVal path As String = Nothing) As String
+        If path Is Nothing Then path = IO.Path.Combine(IO.Path.GetTempPath(), "gi_" & Guid.NewGuid().ToString("N") & ".mdb")
         Using cn As New SqliteConnection("Data Source=" & path)
             cn.Open()
             For Each name As String In tables
@@ -53,7 +53,7 @@ Friend Module GIDatabase
 
     ''' <summary>The design-book database.</summary>
     Friend Function Create() As String
-        Return Create({"T090", "T030", "T031", "T040", "Data"}, Rows)
+        Return Create(New DataSet_GI, {"T090", "T030", "T031", "T040", "Data"}, Rows)
     End Function
 
     ''' <summary>
@@ -66,7 +66,7 @@ Friend Module GIDatabase
             Microsoft.Win32.Registry.SetValue(key, "path", "")
             Return
         End If
-        Dim path As String = Create({"T330"}, {String.Format("INSERT INTO T330 (L000,A000,I000,A001,M010) VALUES (1,'',0,'出力会社名','{0}'),(1,'',0,'出力住所','東京都'),(1,'',0,'出力氏名','山田'),(1,'',0,'出力TEL','03'),(1,'',0,'出力FAX','04')", company)})
+        Dim path As String = Create(New DataSet_GI, {"T330"}, {String.Format("INSERT INTO T330 (L000,A000,I000,A001,M010) VALUES (1,'',0,'出力会社名','{0}'),(1,'',0,'出力住所','東京都'),(1,'',0,'出力氏名','山田'),(1,'',0,'出力TEL','03'),(1,'',0,'出力FAX','04')", company)})
         Global.My.MySettings.Default.DatabaseConnectionString_GIsys = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path
         Microsoft.Win32.Registry.SetValue(key, "path", IO.Path.GetDirectoryName(path))
     End Sub
