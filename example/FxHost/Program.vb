@@ -17,6 +17,8 @@ Module Program
         Select Case args(0).ToUpperInvariant()
             Case "G2" : dataOperator = New FX.DataOperator_G2()
             Case "GI" : dataOperator = New FX.DataOperator_GI()
+            Case "FJ" : dataOperator = New FX.DataOperator_FJ()
+            Case "FI" : dataOperator = New FX.DataOperator_FI()
             Case Else
                 Console.Error.WriteLine("unknown system ID: " & args(0))
                 Return 2

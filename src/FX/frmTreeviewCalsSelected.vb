@@ -1,5 +1,5 @@
-Imports FX.SkClasses.Common.SkStringMath
-Imports FX.SkClasses.Win.SkWinControls
+Imports SkClasses.Common.SkStringMath
+Imports SkClasses.Win.SkWinControls
 
 
 Namespace FX

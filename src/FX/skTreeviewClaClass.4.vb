@@ -1,6 +1,7 @@
 Option Strict Off
 Option Explicit On
 
+Imports FX.skTreeviewClass
 Imports SkClasses.Common
 Imports SkClasses.Common.SkStringMath
 Imports System.Windows.Forms

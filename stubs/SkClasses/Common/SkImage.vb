@@ -19,6 +19,16 @@ Namespace SkClasses.Common.SkImage
             AddBlank(list, TreeViewKeys)
         End Sub
 
+        ''' <summary>Button images of the photo dialog's sub-window (zoom, rotation, original size).</summary>
+        Public Sub GetImage_FX(ByVal list As ImageList)
+            AddBlank(list, New String() {"ZoomIn", "ZoomOut", "Kaiten90", "Kaiten180", "Kaiten270", "motosize"})
+        End Sub
+
+        ''' <summary>The image shown for a photo whose file is missing, under "nofile".</summary>
+        Public Sub GetImage_FX(ByVal images As System.Collections.Generic.Dictionary(Of String, Object))
+            If Not images.ContainsKey("nofile") Then images.Add("nofile", New Bitmap(16, 16))
+        End Sub
+
         ''' <summary>Images of the context menus.</summary>
         Public Sub GetImage_ContextMenu(ByVal list As ImageList)
             AddBlank(list, ContextMenuKeys)

@@ -58,6 +58,30 @@ Namespace SkClasses.Win.SkWinControls
             Next
         End Sub
 
+        ''' <summary>
+        ''' The photo dialog's form: the same control records plus the entries of dic, as records
+        ''' "name&lt;TAB&gt;&lt;TAB&gt;value" joined by CR LF TAB CR LF; prm is filled too.
+        ''' </summary>
+        Public Function getControlPrm(ByVal frm As Form, ByRef prm As String, ByVal dic As Dictionary(Of String, String)) As String
+            Dim records As New List(Of String)
+            For Each record As String In getControlPrm(frm, "").Split(New String() {RecordSeparator}, StringSplitOptions.None)
+                records.Add(record.Replace(NameSeparator, vbTab & vbTab))
+            Next
+            For Each entry As KeyValuePair(Of String, String) In dic
+                records.Add(entry.Key & vbTab & vbTab & entry.Value)
+            Next
+            prm = String.Join(vbCrLf & vbTab & vbCrLf, records)
+            Return prm
+        End Function
+
+        ''' <summary>The entries of dic that name no control of the form (the options getControlPrm added), into other.</summary>
+        Public Sub setOtherParameter(ByVal frm As Form, ByVal dic As Dictionary(Of String, String), ByRef other As Dictionary(Of String, String))
+            Dim prefix As String = FormKey(frm)
+            For Each entry As KeyValuePair(Of String, String) In dic
+                If entry.Key <> prefix AndAlso Not entry.Key.StartsWith(prefix & "\") Then other(entry.Key) = entry.Value
+            Next
+        End Sub
+
         Private Shared Function FormKey(ByVal frm As Form) As String
             Return frm.GetType().FullName.Replace(".", "_")
         End Function
@@ -118,3 +142,4 @@ Namespace SkClasses.Win.SkWinControls
         End Function
     End Class
 End Namespace
+
