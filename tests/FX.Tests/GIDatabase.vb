@@ -1,4 +1,3 @@
-Imports Mono.Data.Sqlite
 Imports FX
 
 ''' <summary>Makes SQLite files standing for a GI design-book database and its system database.</summary>
@@ -14,46 +13,9 @@ Friend Module GIDatabase
             "(1,0,3,0,'舗装','B0030','B','',100,2),(1,0,1,0,'土工','AC0010101','A','',10,1),(1,0,2,1,'掘削','AC0020202','A','ｺｰﾄﾞ_編集=AC0020202_採用;',5,3),(1,1,9,0,'変更明細','','','',0,0)",
         "INSERT INTO Data (A000,A001,I000) VALUES ('設計書','',5)"}
 
-    Private Function SqlType(ByVal type As Type) As String
-        Select Case type.Name
-            Case "Byte" : Return "TINYINT"
-            Case "Int16" : Return "SMALLINT"
-            Case "Int32" : Return "INT"
-            Case "Decimal" : Return "DECIMAL"
-            Case "Double" : Return "DOUBLE"
-            Case "Single" : Return "REAL"
-            Case "DateTime" : Return "DATETIME"
-            Case "Boolean" : Return "BIT"
-            Case "Byte[]" : Return "BLOB"
-            Case Else : Return "TEXT"
-        End Select
-    End Function
-
-    ''' <summary>A SQLite file at path with the tables of the typed DataSet schema named in tables, and the rows of sql.</summary>
-    Friend Function Create(ByVal schema As DataSet, ByVal tables As String(), ByVal sql As String(), Optional ByVal path As String = Nothing) As String
-        If path Is Nothing Then path = IO.Path.Combine(IO.Path.GetTempPath(), "gi_" & Guid.NewGuid().ToString("N") & ".mdb")
-        Using cn As New SqliteConnection("Data Source=" & path)
-            cn.Open()
-            For Each name As String In tables
-                Dim columns = schema.Tables(name).Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName & " " & SqlType(c.DataType))
-                Execute(cn, "CREATE TABLE " & name & " (" & String.Join(",", columns) & ")")
-            Next
-            For Each statement As String In sql
-                Execute(cn, statement)
-            Next
-        End Using
-        Return path
-    End Function
-
-    Private Sub Execute(ByVal cn As SqliteConnection, ByVal sql As String)
-        Using cmd As New SqliteCommand(sql, cn)
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     ''' <summary>The design-book database.</summary>
     Friend Function Create() As String
-        Return Create(New DataSet_GI, {"T090", "T030", "T031", "T040", "Data"}, Rows)
+        Return TestDatabase.Create(New DataSet_GI, {"T090", "T030", "T031", "T040", "Data"}, Rows)
     End Function
 
     ''' <summary>
@@ -66,7 +28,7 @@ Friend Module GIDatabase
             Microsoft.Win32.Registry.SetValue(key, "path", "")
             Return
         End If
-        Dim path As String = Create(New DataSet_GI, {"T330"}, {String.Format("INSERT INTO T330 (L000,A000,I000,A001,M010) VALUES (1,'',0,'出力会社名','{0}'),(1,'',0,'出力住所','東京都'),(1,'',0,'出力氏名','山田'),(1,'',0,'出力TEL','03'),(1,'',0,'出力FAX','04')", company)})
+        Dim path As String = TestDatabase.Create(New DataSet_GI, {"T330"}, {String.Format("INSERT INTO T330 (L000,A000,I000,A001,M010) VALUES (1,'',0,'出力会社名','{0}'),(1,'',0,'出力住所','東京都'),(1,'',0,'出力氏名','山田'),(1,'',0,'出力TEL','03'),(1,'',0,'出力FAX','04')", company)})
         Global.My.MySettings.Default.DatabaseConnectionString_GIsys = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path
         Microsoft.Win32.Registry.SetValue(key, "path", IO.Path.GetDirectoryName(path))
     End Sub

@@ -17,7 +17,7 @@ Friend Module PhotoData
         If Not withFolders Then Return csa
         IO.Directory.CreateDirectory(IO.Path.Combine(files, "Photo"))
         IO.Directory.CreateDirectory(IO.Path.Combine(files, "Draft"))
-        GIDatabase.Create(New DataSet_FJ, {"FOLDERT", "PHOTOT", "DRAFTT"}, {
+        TestDatabase.Create(New DataSet_FJ, {"FOLDERT", "PHOTOT", "DRAFTT"}, {
             "INSERT INTO FOLDERT (FolderNo,FolderMei,ParentNo,POrder) VALUES (2,'工事',1,1),(1,'全体',0,1)",
             "INSERT INTO PHOTOT (PhotoNo,FolderNo,PListNo,PhotoFileName,PCol6,PCol7) VALUES (1,2,1,'P1.JPG','2026/04/01','土工')",
             "INSERT INTO DRAFTT (DraftNo,PhotoNo,DraftFileName,DCol2,DCol3) VALUES (1,1,'D1.JPG','d1.jpg','参考図1')"}, IO.Path.Combine(files, "album.mdb"))
