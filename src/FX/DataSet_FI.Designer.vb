@@ -1,5 +1,5 @@
-'Typed DataSet of the FI (.cdt) data: Table_Photo and Table_Drawing as DataManager_FI fills them and the photo dialog reads them
-'(status 0 and xElementName "" unless set), in the typed-DataSet generator's style.
+'Typed DataSet of the FI (.cdt) data: Table_Photo and Table_Drawing as DataManager_FI fills them and the photo dialog reads them,
+'in the typed-DataSet generator's style.
 Option Strict Off
 Option Explicit On
 
@@ -128,10 +128,6 @@ Partial Public Class DataSet_FI
         
         Private columnDataValue As Global.System.Data.DataColumn
         
-        Private columnstatus As Global.System.Data.DataColumn
-        
-        Private columnxElementName As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -240,22 +236,6 @@ Partial Public Class DataSet_FI
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property statusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnstatus
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property xElementNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnxElementName
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -292,9 +272,9 @@ Partial Public Class DataSet_FI
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddTable_PhotoRow(ByVal ID1 As Integer, ByVal ID2 As Integer, ByVal ParentID As Integer, ByVal Line As Integer, ByVal Kubun As Integer, ByVal Meisyo As String, ByVal Path As String, ByVal DataName As String, ByVal DataValue As String, ByVal status As Integer, ByVal xElementName As String) As Table_PhotoRow
+        Public Overloads Function AddTable_PhotoRow(ByVal ID1 As Integer, ByVal ID2 As Integer, ByVal ParentID As Integer, ByVal Line As Integer, ByVal Kubun As Integer, ByVal Meisyo As String, ByVal Path As String, ByVal DataName As String, ByVal DataValue As String) As Table_PhotoRow
             Dim rowTable_PhotoRow As Table_PhotoRow = CType(Me.NewRow,Table_PhotoRow)
-            Dim columnValuesArray() As Object = New Object() {ID1, ID2, ParentID, Line, Kubun, Meisyo, Path, DataName, DataValue, status, xElementName}
+            Dim columnValuesArray() As Object = New Object() {ID1, ID2, ParentID, Line, Kubun, Meisyo, Path, DataName, DataValue}
             rowTable_PhotoRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowTable_PhotoRow)
             Return rowTable_PhotoRow
@@ -332,8 +312,6 @@ Partial Public Class DataSet_FI
             Me.columnPath = MyBase.Columns("Path")
             Me.columnDataName = MyBase.Columns("DataName")
             Me.columnDataValue = MyBase.Columns("DataValue")
-            Me.columnstatus = MyBase.Columns("status")
-            Me.columnxElementName = MyBase.Columns("xElementName")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -357,14 +335,8 @@ Partial Public Class DataSet_FI
             MyBase.Columns.Add(Me.columnDataName)
             Me.columnDataValue = New Global.System.Data.DataColumn("DataValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataValue)
-            Me.columnstatus = New Global.System.Data.DataColumn("status", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnstatus)
-            Me.columnxElementName = New Global.System.Data.DataColumn("xElementName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnxElementName)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID1}, true))
             Me.columnID1.AllowDBNull = false
-            Me.columnstatus.DefaultValue = CType(0,Integer)
-            Me.columnxElementName.DefaultValue = CType("",String)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -634,36 +606,6 @@ Partial Public Class DataSet_FI
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property status() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableTable_Photo.statusColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'Table_Photo' にある列 'status' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTable_Photo.statusColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property xElementName() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableTable_Photo.xElementNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'Table_Photo' にある列 'xElementName' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTable_Photo.xElementNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsID2Null() As Boolean
             Return Me.IsNull(Me.tableTable_Photo.ID2Column)
         End Function
@@ -748,10 +690,6 @@ Partial Public Class DataSet_FI
         Private columnDataName As Global.System.Data.DataColumn
         
         Private columnDataValue As Global.System.Data.DataColumn
-        
-        Private columnstatus As Global.System.Data.DataColumn
-        
-        Private columnxElementName As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -861,22 +799,6 @@ Partial Public Class DataSet_FI
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property statusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnstatus
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property xElementNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnxElementName
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -913,9 +835,9 @@ Partial Public Class DataSet_FI
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddTable_DrawingRow(ByVal ID1 As Integer, ByVal ID2 As Integer, ByVal ParentID As Integer, ByVal Line As Integer, ByVal Kubun As Integer, ByVal Meisyo As String, ByVal Path As String, ByVal DataName As String, ByVal DataValue As String, ByVal status As Integer, ByVal xElementName As String) As Table_DrawingRow
+        Public Overloads Function AddTable_DrawingRow(ByVal ID1 As Integer, ByVal ID2 As Integer, ByVal ParentID As Integer, ByVal Line As Integer, ByVal Kubun As Integer, ByVal Meisyo As String, ByVal Path As String, ByVal DataName As String, ByVal DataValue As String) As Table_DrawingRow
             Dim rowTable_DrawingRow As Table_DrawingRow = CType(Me.NewRow,Table_DrawingRow)
-            Dim columnValuesArray() As Object = New Object() {ID1, ID2, ParentID, Line, Kubun, Meisyo, Path, DataName, DataValue, status, xElementName}
+            Dim columnValuesArray() As Object = New Object() {ID1, ID2, ParentID, Line, Kubun, Meisyo, Path, DataName, DataValue}
             rowTable_DrawingRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowTable_DrawingRow)
             Return rowTable_DrawingRow
@@ -953,8 +875,6 @@ Partial Public Class DataSet_FI
             Me.columnPath = MyBase.Columns("Path")
             Me.columnDataName = MyBase.Columns("DataName")
             Me.columnDataValue = MyBase.Columns("DataValue")
-            Me.columnstatus = MyBase.Columns("status")
-            Me.columnxElementName = MyBase.Columns("xElementName")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -978,14 +898,8 @@ Partial Public Class DataSet_FI
             MyBase.Columns.Add(Me.columnDataName)
             Me.columnDataValue = New Global.System.Data.DataColumn("DataValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataValue)
-            Me.columnstatus = New Global.System.Data.DataColumn("status", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnstatus)
-            Me.columnxElementName = New Global.System.Data.DataColumn("xElementName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnxElementName)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID1}, true))
             Me.columnID1.AllowDBNull = false
-            Me.columnstatus.DefaultValue = CType(0,Integer)
-            Me.columnxElementName.DefaultValue = CType("",String)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1250,36 +1164,6 @@ Partial Public Class DataSet_FI
             End Get
             Set
                 Me(Me.tableTable_Drawing.DataValueColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property status() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableTable_Drawing.statusColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'Table_Drawing' にある列 'status' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTable_Drawing.statusColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property xElementName() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableTable_Drawing.xElementNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'Table_Drawing' にある列 'xElementName' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTable_Drawing.xElementNameColumn) = value
             End Set
         End Property
         

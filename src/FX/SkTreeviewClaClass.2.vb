@@ -384,11 +384,11 @@ Partial Public Class skTreeviewClaClass
         Dim dt As System.Data.DataTable
         Dim drs As System.Data.OrderedEnumerableRowCollection(Of DataRow)
         dt = ds.Table_Photo
-        ' Keeps rows whose status is 3 or less and sorts them by xElementName, so records come out
-        ' in that order.
+        ' Keeps the photo rows (Kubun 1) in ID1 order; each one's attribute and drawing rows are
+        ' read under it by Photo_FX_dtAnalysis.
         drs = From dr In dt
-            Where dr.Item("status") <= 3 ' mDataStatus.Targeted
-        Order By dr.Item("xElementName")
+            Where dr.Item("Kubun") = 1
+        Order By dr.Item("ID1")
         '進行ダイアログ表示
         fxFrmPrg.ProgressMax = drs.Count
         fxFrmPrg.ProgressMin = 0
@@ -418,9 +418,10 @@ Partial Public Class skTreeviewClaClass
         Next
         strBetsuElement = "図面/図面"
         dt = ds.Table_Drawing
+        ' The top level rows; Zumen_FX_dt_Meisai_Analysis walks down from them.
         drs = From dr In dt
-            Where dr.Item("status") <= 3 ' mDataStatus.Targeted
-        Order By dr.Item("xElementName")
+            Where dr.Item("ParentID") = 0
+        Order By dr.Item("ID1")
         ' CopyToDataTable throws InvalidOperationException when no drawing row passes the filter.
         Dim dt_zumen As System.Data.DataTable = drs.CopyToDataTable
         ' Hands over both the full drawing table and the filtered, sorted copy, together with the
@@ -450,8 +451,8 @@ End Function
         Dim drs As System.Data.OrderedEnumerableRowCollection(Of DataRow)
         dt = ds.Table_Photo
         drs = From dr In dt
-            Where dr.Item("status") <= 3 ' mDataStatus.Targeted
-        Order By dr.Item("xElementName")
+            Where dr.Item("Kubun") = 1
+        Order By dr.Item("ID1")
 
         '進行ダイアログ表示
         fxFrmPrg.ProgressMax = drs.Count

@@ -296,6 +296,9 @@ Partial Public Class frmTreeviewCals
         ' form is then hidden again, because ShowDialog below throws if the form is already
         ' visible.
         Me.Show()
+        ' Under Mono the focus stays on SplitContainer1, so the tree does not select its first node
+        ' on showing as it does on Windows; focusing it selects that node.
+        TreeView1.Focus()
 
         frmTVCalsSelected.setTreeviewSelectedNode(TreeView1)
 
@@ -2120,6 +2123,12 @@ Partial Public Class frmTreeviewCals
         Me.DataGridView1.Height = SplitContainer1.Height
         Me.DataGridView1.Visible = True
 
+    End Sub
+
+    ' Mono's ShowDialog leaves a form that was shown before (main shows it once) disabled, so the
+    ' dialog enables itself when it appears; on Windows it is enabled already.
+    Private Sub frmTreeviewCals_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Me.Visible Then Me.Enabled = True
     End Sub
 
     Private Sub frmTreeviewCals_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

@@ -22,10 +22,10 @@ Partial Public Class skTreeviewClaClass
             Dim id1 As Integer = dt.Rows(rCnt)("ID1")
             Select Case dt.Rows(rCnt)("kubun")
                 Case 0
-                    ' Collects every row in the full table that shares this folder's ID1, with
-                    ' kubun ascending, and makes them the next level of the recursion.
+                    ' Collects every row in the full table whose ParentID is this folder's ID1,
+                    ' with kubun ascending, and makes them the next level of the recursion.
                     Dim wd = From d In dtOrg _
-                                Where d("ID1") = id1 _
+                                Where d("ParentID") = id1 _
                                 Order By d("kubun")
                     If wd.Count > 0 Then
                         Dim dtNew As DataTable = wd.CopyToDataTable
@@ -55,7 +55,7 @@ Partial Public Class skTreeviewClaClass
     End Sub
 
     ''' <summary>
-    ''' Turns one photo record into tree entries. All rows sharing the photo's ID1 are read. kubun 2
+    ''' Turns one photo record into tree entries. All rows whose ParentID is the photo's ID1 are read. kubun 2
     ''' rows become key=value; pairs and fill the classification values. kubun 3 rows each yield a
     ''' reference-drawing fragment. The result is the photo entry followed by one leaf entry per
     ''' drawing, and intRecCnt advances once for each. Returns Abort after a message if no rows
@@ -88,7 +88,7 @@ Partial Public Class skTreeviewClaClass
         Call FX_FilePathBunkatu(dtProw, strFileDrive, filePath, OrgFileName)
 
         Dim wd = From d In dt _
-                Where d("ID1") = id1 _
+                Where d("ParentID") = id1 _
                 Order By d("kubun")
         If wd.Count = 0 Then
             MessageBox.Show("要素が見つかりません。" & vbCrLf & _
@@ -285,7 +285,7 @@ Partial Public Class skTreeviewClaClass
     End Sub
 
     ''' <summary>
-    ''' Builds one reference drawing's fragment from every row in dt with the drawing's ID1. It
+    ''' Builds one reference drawing's fragment from every row in dt whose ParentID is the drawing's ID1. It
     ''' appends key=value; pairs, then FilePath and FileDrive, and the fragment ends without a
     ''' semicolon.
     ''' </summary>
@@ -301,7 +301,7 @@ Partial Public Class skTreeviewClaClass
 
 
         Dim wd = From d In dt _
-                Where d("ID1") = id1 _
+                Where d("ParentID") = id1 _
                 Order By d("kubun")
 
         For Each row As DataRow In wd

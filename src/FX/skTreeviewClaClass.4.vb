@@ -21,7 +21,7 @@ Partial Public Class skTreeviewClaClass
     ''' for the next drawing.
     ''' </summary>
     Protected Sub Zumen_FX_dtAnalysis(ByVal dtOrg As DataTable, ByRef strElement As String, ByVal dtProw As DataRow, ByRef intRecCnt As Integer, ByVal strNodePath As String) '図面属性データセットを加工し保存する(but file path は1ファイルで一定だが可変に)
-        ' ID1 links the parent row to its child attribute rows in dtOrg.
+        ' A child attribute row in dtOrg has the parent row's ID1 as its ParentID.
         Dim intR As Integer = dtProw("ID1")
 
         ' dMoji always ends with one empty slot, because each raster fills the last slot and then
@@ -34,11 +34,11 @@ Partial Public Class skTreeviewClaClass
         ' drawing record below.
         FX_FilePathBunkatu(dtProw, strDrive, strFileName, strOrgFileName)
 
-        ' Only rows sharing this ID1 are used, and their ID2 order decides the order of the
+        ' Only rows under this ID1 are used, and their ID2 order decides the order of the
         ' key=value pairs in strElement.
         Dim dataTable As IEnumerable(Of DataRow) = _
             From f In dtOrg _
-            Where (f("ID1") = intR) _
+            Where (f("ParentID") = intR) _
             Order By f("ID2") _
             Select f
 

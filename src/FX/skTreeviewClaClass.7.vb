@@ -287,9 +287,9 @@ Partial Public Class skTreeviewClaClass
             If Replace(strRootPath, "/", "\").Substring(strRootPath.Length - 1, 1) <> "\" Then strRootPath = strRootPath & "\"
         End If
 
-        ' Strips a single leading separator so the path joins under the root. A UNC "\\" prefix is
-        ' kept.
-        If Replace(strFpath, "/", "\").Substring(0, 1) = "\" And Not Replace(strFpath, "/", "\").Substring(0, 2) = "\\" Then
+        ' Strips a single leading separator so the path joins under the root, when there is one; a
+        ' rooted path without a drive stays rooted. A UNC "\\" prefix is kept.
+        If strRootPath.Length > 0 AndAlso Replace(strFpath, "/", "\").Substring(0, 1) = "\" And Not Replace(strFpath, "/", "\").Substring(0, 2) = "\\" Then
             strFpath = strFpath.Substring(1)
         End If
 
@@ -304,8 +304,10 @@ Partial Public Class skTreeviewClaClass
                     CtlHairetu("PImage1", index).tag = strRootPath & strFpath
 
                 Else
-                    ' Image.FromFile keeps the file open for as long as the image exists.
-                    CtlHairetu("PImage1", index).Image = Image.FromFile(strRootPath & strFpath)
+                    ' Image.FromFile keeps the file open for as long as the image exists. The native image
+                    ' loader under Mono reads "\" as part of a file name, so the path is given in the
+                    ' platform's separators (unchanged on Windows).
+                    CtlHairetu("PImage1", index).Image = Image.FromFile(Replace(strRootPath & strFpath, "\", IO.Path.DirectorySeparatorChar))
                     CtlHairetu("PImage1", index).tag = strRootPath & strFpath
                     If CtlHairetu("PImage1", index).tag <> "" And IsNothing(CtlHairetu("PImage1", index).image) = False Then
                         If Not m_dicImage.ContainsKey(CtlHairetu("PImage1", index).tag) Then

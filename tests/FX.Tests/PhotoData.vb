@@ -4,7 +4,7 @@ Imports FX
 Friend Module PhotoData
 
     ''' <summary>
-    ''' album.csa (version 11, photo properties 撮影日 and 工種) beside album.Files with Photo, Draft and
+    ''' album.csa (version 11, photo properties 撮影年月日 and 工種) beside album.Files with Photo, Draft and
     ''' album.mdb: folders 1 全体 > 2 工事, photo 1 (P1.JPG) in folder 2 with drawing D1.JPG.
     ''' </summary>
     Friend Function CreateAlbum(Optional ByVal withFolders As Boolean = True) As String
@@ -13,7 +13,7 @@ Friend Module PhotoData
         IO.Directory.CreateDirectory(dir)
         Dim csa As String = IO.Path.Combine(dir, "album.csa")
         IO.File.WriteAllText(csa, "<CalStudioAlbum Version=""11.0"" TemplateName=""標準""><AlbumPropertyList><Property Key=""工事名称"" Value=""道路工事"" /></AlbumPropertyList>" &
-                                  "<PhotoPropertyList><Property Key=""撮影日"" /><Property Key=""工種"" /></PhotoPropertyList></CalStudioAlbum>")
+                                  "<PhotoPropertyList><Property Key=""撮影年月日"" /><Property Key=""工種"" /></PhotoPropertyList></CalStudioAlbum>")
         If Not withFolders Then Return csa
         IO.Directory.CreateDirectory(IO.Path.Combine(files, "Photo"))
         IO.Directory.CreateDirectory(IO.Path.Combine(files, "Draft"))

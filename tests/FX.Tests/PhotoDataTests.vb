@@ -15,7 +15,7 @@ Public Class DataManager_FJTests
 
         Assert.True(New DataManager_FJ().DataRead(ds, dic))
 
-        Assert.Equal({"0:1:0:全体", "0:2:1:工事", "1:3:2:P1.JPG", "2:4:3:撮影日", "2:5:3:工種", "3:6:3:D1.JPG",
+        Assert.Equal({"0:1:0:全体", "0:2:1:工事", "1:3:2:P1.JPG", "2:4:3:撮影年月日", "2:5:3:工種", "3:6:3:D1.JPG",
                       "4:7:6:参考図ファイル名", "4:8:6:参考図ファイル日本語名", "4:9:6:参考図タイトル", "4:10:6:付加情報予備"}, Rows(ds.Tables("Table_Photo")))
         Assert.Equal("土工", ds.Tables("Table_Photo").Rows(4)("DataValue"))
         Assert.Equal("参考図1", ds.Tables("Table_Photo").Rows(7)("DataValue"))
@@ -59,7 +59,6 @@ Public Class DataManager_FITests
         Dim photos = ds.Tables("Table_Photo").AsEnumerable().Select(Function(r) String.Format("{0}:{1}:{2}:{3}{4}", r("Kubun"), r("ID1"), r("ParentID"), r("Meisyo"), r("DataName"))).ToArray()
         Assert.Equal({"0:1:0:道路工事", "0:2:1:施工状況", "1:3:2:P1.JPG", "2:4:3:写真ファイルパス", "2:5:3:写真区分", "2:6:3:撮影年月日"}, photos)
         Assert.Equal("道路工事", ds.Tables("Table_Drawing").Rows(0)("Meisyo"))
-        Assert.Equal(0, ds.Tables("Table_Photo").Rows(2)("status"))
     End Sub
 
     <Fact>

@@ -8,10 +8,10 @@ Namespace SkClasses.Win.SkWinControls
     Public Class skTreeview
         Private Const Target As String = "検索対象\"
 
-        ''' <summary>The part of a "/" or "\" separated path before its last segment ("" for one segment).</summary>
+        ''' <summary>The part of a "/" or "\" separated path before its last segment, "/" separated ("" for one segment).</summary>
         Public Function ParentPath(ByVal path As String) As String
             Dim pos As Integer = path.LastIndexOfAny(New Char() {"/"c, "\"c})
-            Return If(pos < 0, "", path.Substring(0, pos))
+            Return If(pos < 0, "", path.Substring(0, pos).Replace("\"c, "/"c))
         End Function
 
         ''' <summary>The node under root (root included) whose key, its parent's FullPath and its Name, equals key.</summary>
