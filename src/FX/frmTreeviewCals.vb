@@ -564,10 +564,10 @@ Partial Public Class frmTreeviewCals
                     Case "frmTreeviewCalSub_Widtn".ToLower
                         frmTVCalsSub.Width = sKey.Value
                     Case "frmTreeviewCalSub_スプリット位置率".ToLower
-                        If m_dicTVKensaku.ContainsKey(sKey.Key) Then
-                            m_dicTVKensaku(sKey.Key) = sKey.Value
+                        If m_dicPrm.ContainsKey(sKey.Key) Then
+                            m_dicPrm(sKey.Key) = sKey.Value
                         Else
-                            m_dicTVKensaku.Add(sKey.Key, sKey.Value)
+                            m_dicPrm.Add(sKey.Key, sKey.Value)
                         End If
                         ' The saved split ratio is applied to the detail window through its own
                         ' setter.

@@ -5,9 +5,9 @@ Friend Module PhotoData
 
     ''' <summary>
     ''' album.csa (version 11, photo properties 撮影年月日 and 工種) beside album.Files with Photo, Draft and
-    ''' album.mdb: folders 1 全体 > 2 工事, photo 1 (P1.JPG) in folder 2 with drawing D1.JPG.
+    ''' album.mdb: folders 1 全体 > 2 工事, photos P1.JPG (with drawing D1.JPG) to P&lt;photos&gt;.JPG in folder 2.
     ''' </summary>
-    Friend Function CreateAlbum(Optional ByVal withFolders As Boolean = True) As String
+    Friend Function CreateAlbum(Optional ByVal withFolders As Boolean = True, Optional ByVal photos As Integer = 1) As String
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "fj_" & Guid.NewGuid().ToString("N"))
         Dim files As String = IO.Path.Combine(dir, "album.Files")
         IO.Directory.CreateDirectory(dir)
@@ -19,7 +19,8 @@ Friend Module PhotoData
         IO.Directory.CreateDirectory(IO.Path.Combine(files, "Draft"))
         TestDatabase.Create(New DataSet_FJ, {"FOLDERT", "PHOTOT", "DRAFTT"}, {
             "INSERT INTO FOLDERT (FolderNo,FolderMei,ParentNo,POrder) VALUES (2,'工事',1,1),(1,'全体',0,1)",
-            "INSERT INTO PHOTOT (PhotoNo,FolderNo,PListNo,PhotoFileName,PCol6,PCol7) VALUES (1,2,1,'P1.JPG','2026/04/01','土工')",
+            "INSERT INTO PHOTOT (PhotoNo,FolderNo,PListNo,PhotoFileName,PCol6,PCol7) VALUES " &
+                String.Join(",", Enumerable.Range(1, photos).Select(Function(n) String.Format("({0},2,{0},'P{0}.JPG','2026/04/01','土工')", n))),
             "INSERT INTO DRAFTT (DraftNo,PhotoNo,DraftFileName,DCol2,DCol3) VALUES (1,1,'D1.JPG','d1.jpg','参考図1')"}, IO.Path.Combine(files, "album.mdb"))
         Global.My.MySettings.Default.DatabaseConnectionString_FJ = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(files, "album.mdb")
         Return csa
