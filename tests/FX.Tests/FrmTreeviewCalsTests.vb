@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Windows.Forms
 Imports FX
 
@@ -50,6 +51,7 @@ Public Class FrmTreeviewCalsTests
         Dim pages As New List(Of String())
         Dialogs.AnswerNext(Of frmTreeviewCals)(Sub(form)
                                                    form.CheckHyojiSubFolder.Checked = True
+                                                   form.CheckHyojiSankozu.Checked = False
                                                    form.cbxMaisu.Text = "9枚"
                                                    form.TreeView1.SelectedNode = Node(form.TreeView1.Nodes, "土工")
                                                    pages.Add(Thumbnails(form))
@@ -62,5 +64,50 @@ Public Class FrmTreeviewCalsTests
 
         Assert.Equal(Enumerable.Range(1, 9).Select(Function(n) "P" & n & ".JPG()"), pages(0))
         Assert.Equal({"P10.JPG()", "P11.JPG()", "P12.JPG()"}, pages(1))
+    End Sub
+    Private Shared Sub Raise(ByVal target As Object, ByVal handler As String, ByVal ParamArray args As Object())
+        target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
+    End Sub
+
+    <Fact>
+    Public Sub TreeSearch_MovesToTheNextAndPreviousMatch()
+        Dim visited As New List(Of String)
+        Dialogs.AnswerNext(Of frmTreeviewCals)(Sub(form)
+                                                   Dim strip = CType(GetType(frmTreeviewCals).GetField("ContextMenuStripTRVKensakuM", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), ContextMenuStrip)
+                                                   Dim box = CType(strip.Items(0), ToolStripTextBox)
+                                                   box.Text = "土工"
+                                                   Dialogs.CloseNextMessageBox()
+                                                   Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                                                   visited.Add(form.TreeView1.SelectedNode.FullPath)
+                                                   Raise(form, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.N))
+                                                   visited.Add(form.TreeView1.SelectedNode.FullPath)
+                                                   Raise(form, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.B))
+                                                   visited.Add(form.TreeView1.SelectedNode.FullPath)
+                                                   form.btnCancel.PerformClick()
+                                               End Sub)
+
+        Call New frmTreeviewCals().frmTVCals(Album())
+
+        Assert.EndsWith("土工", visited(0))
+        Assert.Equal({visited(0), visited(0) & "\土工", visited(0)}, visited)
+    End Sub
+
+    <Fact>
+    Public Sub UserDefault_SavedSettingsComeBack()
+        Dim restored As Boolean
+        Dialogs.AnswerNext(Of frmTreeviewCals)(Sub(form)
+                                                   form.CheckHyojiSankozu.Checked = True
+                                                   Dialogs.CloseNextMessageBox()
+                                                   Raise(form, "frmTreeview_SyokitiHozon")
+                                                   form.CheckHyojiSankozu.Checked = False
+                                                   Dialogs.CloseNextMessageBox()
+                                                   Raise(form, "frmTreeview_Syokika_yuser")
+                                                   restored = form.CheckHyojiSankozu.Checked
+                                                   form.btnCancel.PerformClick()
+                                               End Sub)
+
+        Call New frmTreeviewCals().frmTVCals(Album())
+
+        Assert.True(restored)
     End Sub
 End Class
