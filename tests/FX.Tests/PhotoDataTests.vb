@@ -26,7 +26,7 @@ Public Class DataManager_FJTests
         Dim manager As New DataManager_FJ()
         Assert.True(manager.DataReadCheck(New Dictionary(Of String, Object) From {{"データベースパス", PhotoData.CreateAlbum()}}))
 
-        Dialogs.AnswerNext(Of Form)(Sub(box) box.Close())
+        Dialogs.CloseNextMessageBox()
         Assert.False(manager.DataReadCheck(New Dictionary(Of String, Object) From {{"データベースパス", PhotoData.CreateAlbum(withFolders:=False)}}))
     End Sub
 
@@ -66,7 +66,7 @@ Public Class DataManager_FITests
         Dim manager As New DataManager_FI()
         Assert.True(manager.DataReadCheck(New Dictionary(Of String, Object) From {{"データベースパス", PhotoData.CreateCdt()}}))
 
-        Dialogs.AnswerNext(Of Form)(Sub(box) box.Close())
+        Dialogs.CloseNextMessageBox()
         Assert.False(manager.DataReadCheck(New Dictionary(Of String, Object) From {{"データベースパス", PhotoData.CreateCdt(calsMode:=False)}}))
     End Sub
 
