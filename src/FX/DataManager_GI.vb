@@ -161,7 +161,7 @@ Partial Public Class DataManager_GI
             Dim ID2 As Integer
             ID1 = cls_DicSyori.ValueGet(dic, "工事No", 0)
             ID2 = cls_DicSyori.ValueGet(dic, "積算No", 0)
-            ' DataGet checks before it reads, so the 作成日 to compare comes from the dictionary.
+            ' The 作成日 handed back by the selection (or the caller's) is compared with the estimate's M900 作成日.
             Me.dat_DataSakusei = cls_DicSyori.ValueGet(dic, "作成日", GetType(Date), Me.dat_DataSakusei)
 
             tmpTbl = Me.ta_T031.GetDataByID(ID1, ID2)

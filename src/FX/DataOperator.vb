@@ -163,6 +163,9 @@ Public MustInherit Class DataOperator
                     ' Repeats select, set source and check until data exists. The only other ways
                     ' out are a cancelled selection and a failed DataSourceSet.
                     Do
+                        ' 選ばれた値を消して選び直させる(FJ・FIはファイル選択、GIは設計書選択から)
+                        gdicPrm.Remove("工事No")
+                        gdicPrm.Remove("作成日")
 
                         '再度パラメータの選択
                         If Me.DataSelect(strDataBasePath, gdicPrm) = False Then

@@ -28,6 +28,7 @@ Namespace FX
             ' intRtn uses -1 to mean "continue / accepted". frmView is 0 when the project tree
             ' must be shown and -1 when the caller already supplied a project number.
             Dim intRtn, frmView As Integer
+            Dim blnDialog As Boolean    'ダイアログで選ばれたか
             Dim datSet As New DataSet, dtaTemp As DataTable
             Dim frmSekisan As frmTreeview_GI_Sub
             Dim ds As DataOperator_GI = New DataOperator_GI
@@ -71,6 +72,7 @@ Namespace FX
 
                         'メモリの解放
                         frmTV = Nothing
+                        blnDialog = True
                     Else
                         intRtn = -1
                     End If
@@ -132,6 +134,7 @@ Namespace FX
                             End If
                             'フォームの表示
                             frmSekisan.ShowDialog()
+                            blnDialog = True
                             intSekisanID = frmSekisan.SekisanNo
                             intLV = frmSekisan.Level
                             blnTokutanMeisai = frmSekisan.TokutanMeisai
@@ -141,6 +144,14 @@ Namespace FX
                             intRtn = frmSekisan.Cancel
                             'メモリの解放
                             frmSekisan = Nothing
+                        End If
+
+                        '---ダイアログで選ばれた積算の作成日(M900)を返す。記録がなければ今の値のまま---
+                        If intRtn = -1 AndAlso blnDialog Then
+                            For Each rowTemp In varTEnumer
+                                Dim strDate As String = New SkClasses.Common.SkStringMath.SkStringData().PrmGet(rowTemp("T031_M900_" & intSekisanID).ToString(), "作成日")
+                                If strDate.Length > 0 Then datDataSakusei = DateTime.Parse(strDate)
+                            Next
                         End If
 
                         '---現在のボタンの取得--------------------------------------------

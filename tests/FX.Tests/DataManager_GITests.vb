@@ -57,7 +57,7 @@ Public Class DataOperator_GITests
     <Fact>
     Public Sub DataGet_ReturnsTheChosenEstimateThroughBothDialogs()
         Dim xml As XDocument = Nothing
-        Dim dic As New Dictionary(Of String, Object) From {{"データベースパス", GIDatabase.Create()}, {"XMLタイプ", "LORSANIA"}, {"作成日", #4/1/2026#}}
+        Dim dic As New Dictionary(Of String, Object) From {{"データベースパス", GIDatabase.Create()}, {"XMLタイプ", "LORSANIA"}}
         Dialogs.AnswerNext(Of frmTreeview_GI)(
             Sub(form)
                 form.TreeView1.SelectedNode = form.TreeView1.Nodes(0)
@@ -77,6 +77,7 @@ Public Class DataOperator_GITests
         Assert.Equal(1, dic("工事No"))
         Assert.Equal(0, dic("積算No"))
         Assert.Equal("道路工事 第1工区", dic("工事名"))
+        Assert.Equal(#4/1/2026#, dic("作成日"))
         Dim ns As XNamespace = "urn:FX:GI"
         Assert.Equal("1", xml.Root.Element(ns + "工事").Attribute("工事No").Value)
         Dim top As XElement = xml.Root.Element(ns + "積算明細").Element(ns + "明細")

@@ -84,3 +84,29 @@ Public Class DataManager_FITests
         Assert.Equal("道路工事", xml.Root.Element(ns + "図面一覧").Element(ns + "フォルダ").Attribute("名称").Value)
     End Sub
 End Class
+
+Public Class DataOperator_FJTests
+
+    <Fact>
+    Public Sub DataGet_AsksForAnotherFileWhenTheAlbumIsMissing()
+        Dim csa As String = PhotoData.CreateAlbum(withFolders:=False)
+        Dim dic As New Dictionary(Of String, Object) From {{"データベースパス", csa}, {"XMLタイプ", "LORSANIA"}, {"作成日", IO.File.GetCreationTime(csa)}}
+        ' Closes each dialog as it appears: the two messages, then the file dialog, which cancels.
+        Dim seen As New List(Of String)
+        Dim closeEach As EventHandler = Sub(sender, e)
+                                            For Each form As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.Modal).ToArray()
+                                                seen.Add(form.GetType().Name)
+                                                If seen.Count > 3 Then Throw New InvalidOperationException("no file dialog after: " & String.Join(", ", seen))
+                                                form.Close()
+                                            Next
+                                        End Sub
+        AddHandler Application.Idle, closeEach
+        Try
+            Assert.False(New DataOperator_FJ().DataGet(Nothing, dic))
+        Finally
+            RemoveHandler Application.Idle, closeEach
+        End Try
+
+        Assert.Equal({"MessageBoxForm", "MessageBoxForm", "DialogForm"}, seen)
+    End Sub
+End Class
