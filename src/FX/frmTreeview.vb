@@ -188,6 +188,9 @@ Public Class frmTreeview
         ' first it sits above the entries built from "グリッド明細".
         TSTB = New ToolStripTextBox
         AddHandler TSTB.KeyDown, AddressOf GRVitemKensakuText_KeyDown
+        ' Mono's dropdown takes Enter as a click and closes, so the box gets no KeyDown for it, only
+        ' its KeyUp; under Mono that KeyUp runs the search.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then AddHandler TSTB.KeyUp, AddressOf GRVitemKensakuText_KeyDown
         TSTB.Text = "検索"
 
         TSMI.Text = "検索文字列"
@@ -435,6 +438,16 @@ Public Class frmTreeview
             End If
         End If
 
+    End Sub
+
+    ' Mono's DataGridView never raises CellContextMenuStripNeeded, so a right-click on a cell showed
+    ' the form's menu; under Mono the grid takes the strip the handler above picks for that cell.
+    Private Sub DataGridView1_CellMouseDown(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseDown
+        If e.Button = MouseButtons.Right AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
+            Dim args As New DataGridViewCellContextMenuStripNeededEventArgs(e.ColumnIndex, e.RowIndex)
+            DataGridView_CellContextMenuStripNeeded(sender, args)
+            DataGridView1.ContextMenuStrip = args.ContextMenuStrip
+        End If
     End Sub
 
 #Region "コンテキストメニュー処理をここに書くことによりTOOLSSTRIPテキストBOX内の文字列の削除が早くなる"

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Windows.Forms
 
 ''' <summary>Answers the next dialog of a type from the UI loop, as a user would.</summary>
@@ -17,5 +18,10 @@ Friend Module Dialogs
     ''' <summary>Closes the next message box.</summary>
     Friend Sub CloseNextMessageBox()
         AnswerNext(Of Form)(Sub(box) box.Close(), Function(f) f.GetType().Name.Contains("MessageBox"))
+    End Sub
+
+    ''' <summary>Calls a protected method (an On... event raiser or a handler), as the UI loop would.</summary>
+    Friend Sub Raise(ByVal target As Object, ByVal handler As String, ByVal ParamArray args As Object())
+        target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
     End Sub
 End Module

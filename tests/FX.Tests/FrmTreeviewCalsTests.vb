@@ -65,10 +65,6 @@ Public Class FrmTreeviewCalsTests
         Assert.Equal(Enumerable.Range(1, 9).Select(Function(n) "P" & n & ".JPG()"), pages(0))
         Assert.Equal({"P10.JPG()", "P11.JPG()", "P12.JPG()"}, pages(1))
     End Sub
-    Private Shared Sub Raise(ByVal target As Object, ByVal handler As String, ByVal ParamArray args As Object())
-        target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
-    End Sub
-
     <Fact>
     Public Sub TreeSearch_MovesToTheNextAndPreviousMatch()
         Dim visited As New List(Of String)
@@ -77,11 +73,11 @@ Public Class FrmTreeviewCalsTests
                                                    Dim box = CType(strip.Items(0), ToolStripTextBox)
                                                    box.Text = "土工"
                                                    Dialogs.CloseNextMessageBox()
-                                                   Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                                                   Dialogs.Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                                                    visited.Add(form.TreeView1.SelectedNode.FullPath)
-                                                   Raise(form, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.N))
+                                                   Dialogs.Raise(form, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.N))
                                                    visited.Add(form.TreeView1.SelectedNode.FullPath)
-                                                   Raise(form, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.B))
+                                                   Dialogs.Raise(form, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.B))
                                                    visited.Add(form.TreeView1.SelectedNode.FullPath)
                                                    form.btnCancel.PerformClick()
                                                End Sub)
@@ -98,10 +94,10 @@ Public Class FrmTreeviewCalsTests
         Dialogs.AnswerNext(Of frmTreeviewCals)(Sub(form)
                                                    form.CheckHyojiSankozu.Checked = True
                                                    Dialogs.CloseNextMessageBox()
-                                                   Raise(form, "frmTreeview_SyokitiHozon")
+                                                   Dialogs.Raise(form, "frmTreeview_SyokitiHozon")
                                                    form.CheckHyojiSankozu.Checked = False
                                                    Dialogs.CloseNextMessageBox()
-                                                   Raise(form, "frmTreeview_Syokika_yuser")
+                                                   Dialogs.Raise(form, "frmTreeview_Syokika_yuser")
                                                    restored = form.CheckHyojiSankozu.Checked
                                                    form.btnCancel.PerformClick()
                                                End Sub)

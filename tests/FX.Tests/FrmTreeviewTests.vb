@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports FX
 
@@ -49,12 +48,13 @@ Public Class FrmTreeviewTests
         Using form As New frmTreeview
             form.main(Table())
             form.TreeView1.SelectedNode = form.TreeView1.Nodes(0)
-            form.DataGridView1.CurrentCell = form.DataGridView1.Rows(0).Cells("Title")
+            Dim grid As DataGridView = form.DataGridView1
+            Dialogs.Raise(grid, "OnCellMouseDown", New DataGridViewCellMouseEventArgs(grid.Columns("Title").Index, 0, 5, 5, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)))
 
-            Dim strip = CType(GetType(frmTreeview).GetField("ContextMenuStripGRVKensaku", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), ContextMenuStrip)
-            Dim box = CType(strip.Items(0), ToolStripTextBox)
+            Dim search = CType(grid.ContextMenuStrip.Items.Cast(Of ToolStripItem)().First(Function(item) item.Text = "検索文字列"), ToolStripMenuItem)
+            Dim box = CType(search.DropDownItems(0), ToolStripTextBox)
             box.Text = "nan"
-            GetType(ToolStripTextBox).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+            Dialogs.Raise(box, "OnKeyUp", New KeyEventArgs(Keys.Enter))
 
             Assert.Equal({"banana"}, Titles(form))
         End Using
