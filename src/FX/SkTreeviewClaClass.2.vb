@@ -375,7 +375,7 @@ Partial Public Class skTreeviewClaClass
 #Region "FI生成　DataTableからfx形式文字列への変換　写真"
     ''' <summary>
     ''' Converts photo rows and then drawing rows. One count variable is passed to both analyses,
-    ''' progress is shown only for photos, and the dialog is left open.
+    ''' progress is shown only for photos, and the dialog is closed at the end.
     ''' </summary>
     Public Function dt_FX_toStr(ds As DataSet_FI, ByRef strDic As String()) As DialogResult
         Dim count As Integer
@@ -431,7 +431,9 @@ Partial Public Class skTreeviewClaClass
         ' yields a single empty entry.
         Dim strPicElements() As String = Split(strAllElement, "[改行]" & vbCr & "[改行]")
         strDic = strPicElements
-        ' Returns the dialog's current result while the form stays visible.
+        fxFrmPrg.Close()
+        fxFrmPrg.Dispose()
+        ' Returns Abort when the run was stopped; otherwise whatever result the dialog holds.
         Return fxFrmPrg.DialogResult
 
 End Function

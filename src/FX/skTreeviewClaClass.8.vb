@@ -355,17 +355,17 @@ Partial Public Class skTreeviewClaClass
                 If skStringData.PrmGet(node.tag, "参考図") <> "1" Then
                     intYusenjyun = 1
                     intDataID = 2
-                    ' Builds the folder from the drive letter and the parent of filepath with
-                    ' slashes turned to backslashes. For example, drive "D" and parent "a/b" give
-                    ' "D:a\b".
-                    strFolderName = skStringData.PrmGet(node.Tag, "fileDrive") & ":" & Replace(skWinConTV.ParentPath(skStringData.PrmGet(node.Tag, "filepath")), "/", "\")
+                    ' Builds the folder from the drive letter and its colon, when there is a drive,
+                    ' and the parent of filepath with slashes turned to backslashes. For example,
+                    ' drive "D" and parent "a/b" give "D:a\b", no drive gives "a\b".
+                    strFolderName = If(skStringData.PrmGet(node.Tag, "fileDrive").Trim <> "", skStringData.PrmGet(node.Tag, "fileDrive") & ":", "") & Replace(skWinConTV.ParentPath(skStringData.PrmGet(node.Tag, "filepath")), "/", "\")
                     strFAll = skStringData.PrmGet(node.tag, "orgFileName")
                     dic.Clear()
                     dic.Add("filenameJ_cal", "写真ファイル日本語名")
                 Else '参考図
                     intYusenjyun = 3
                     intDataID = 4
-                    strFolderName = skStringData.PrmGet(node.Tag, "fileDrive") & ":" & Replace(skWinConTV.ParentPath(skStringData.PrmGet(node.Tag, "filepath")), "/", "\")
+                    strFolderName = If(skStringData.PrmGet(node.Tag, "fileDrive").Trim <> "", skStringData.PrmGet(node.Tag, "fileDrive") & ":", "") & Replace(skWinConTV.ParentPath(skStringData.PrmGet(node.Tag, "filepath")), "/", "\")
                     strFAll = skStringData.PrmGet(node.tag, "FukaFName")
                     dic.Clear()
                     dic.Add("FukaFnameJ", "参考図ファイル日本語名")

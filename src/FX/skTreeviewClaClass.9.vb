@@ -48,8 +48,8 @@ Partial Public Class skTreeviewClaClass
                 If skStringData.PrmGet(nodY.tag, "参考図") <> "1" Then
                     kubun = 1
                     intBunkatuRow = 2
-                    ' The drive and colon are added only when fileDrive is not blank, while the
-                    ' reference drawing branch below always adds them.
+                    ' The drive and colon are added only when fileDrive is not blank, as in the
+                    ' reference drawing branch below.
                     If skStringData.PrmGet(nodY.Tag, "fileDrive").Trim <> "" Then
                         ' If fileDrive is D and ParentPath returns x/y, strPath becomes D:x\y.
                         strPath = skStringData.PrmGet(nodY.Tag, "fileDrive") & ":" & Replace(skWinConTV.ParentPath(skStringData.PrmGet(nodY.Tag, "filepath")), "/", "\")
@@ -63,7 +63,7 @@ Partial Public Class skTreeviewClaClass
                 Else
                     kubun = 3
                     intBunkatuRow = 4
-                    strPath = skStringData.PrmGet(nodY.Tag, "fileDrive") & ":" & Replace(skWinConTV.ParentPath(skStringData.PrmGet(nodY.Tag, "filepath")), "/", "\")
+                    strPath = If(skStringData.PrmGet(nodY.Tag, "fileDrive").Trim <> "", skStringData.PrmGet(nodY.Tag, "fileDrive") & ":", "") & Replace(skWinConTV.ParentPath(skStringData.PrmGet(nodY.Tag, "filepath")), "/", "\")
                     strFname = skStringData.PrmGet(nodY.tag, "FukaFName")
                     listFJ.Clear()
                     listFJ.Add("FukaFnameJ", "参考図ファイル日本語名")

@@ -37,6 +37,10 @@ Public Class FrmTreeviewCalsTests
 
         Dim rows = ds.Table_Photo.Select().Select(Function(r) r("Kubun") & ":" & r("Meisyo") & r("DataName")).ToArray()
         Assert.Equal({"0:選択データ", "1:P1.JPG", "2:写真ファイル日本語名", "3:d1.jpg", "4:参考図ファイル日本語名"}, rows)
+        ' A drawing with no drive letter keeps its folder as it is, with no ":" before it.
+        Dim drawingPath As String = CStr(ds.Table_Photo.Select("Kubun = 3").Single()("Path"))
+        Assert.DoesNotContain(":", drawingPath)
+        Assert.EndsWith("\album.Files\Draft", drawingPath)
     End Sub
 
     <Fact>

@@ -30,7 +30,7 @@ Friend Module PhotoData
     Friend Function CreateCdt(Optional ByVal calsMode As Boolean = True) As String
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "fi_" & Guid.NewGuid().ToString("N") & ".cdt")
         IO.File.WriteAllText(path, "<CDT><Version " & If(calsMode, "CALSMODE=""1""", "") & " /><Index><property komoku=""工事名称"" Value=""道路工事"" /></Index>" &
-                                   "<Photo><group name=""picture""><item><property komoku=""元のファイル名"" Value=""P1.JPG"" /><property komoku=""写真ファイルパス"" Value=""PHOTO/PIC/P1.JPG"" />" &
+                                   "<Photo><group name=""picture""><item><property komoku=""元のファイル名"" Value=""P1.JPG"" /><property komoku=""写真ファイルパス"" Value=""PHOTO/PIC"" />" &
                                    "<property komoku=""写真区分"" Value=""施工状況"" /><property komoku=""撮影年月日"" Value=""2026-04-01"" /></item></group></Photo></CDT>")
         Return path
     End Function
