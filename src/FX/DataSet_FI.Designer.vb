@@ -829,22 +829,6 @@ Partial Public Class DataSet_FI
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddTable_DrawingRow(ByVal row As Table_DrawingRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddTable_DrawingRow(ByVal ID1 As Integer, ByVal ID2 As Integer, ByVal ParentID As Integer, ByVal Line As Integer, ByVal Kubun As Integer, ByVal Meisyo As String, ByVal Path As String, ByVal DataName As String, ByVal DataValue As String) As Table_DrawingRow
-            Dim rowTable_DrawingRow As Table_DrawingRow = CType(Me.NewRow,Table_DrawingRow)
-            Dim columnValuesArray() As Object = New Object() {ID1, ID2, ParentID, Line, Kubun, Meisyo, Path, DataName, DataValue}
-            rowTable_DrawingRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowTable_DrawingRow)
-            Return rowTable_DrawingRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function FindByID1(ByVal ID1 As Integer) As Table_DrawingRow
             Return CType(Me.Rows.Find(New Object() {ID1}),Table_DrawingRow)
         End Function
@@ -904,12 +888,6 @@ Partial Public Class DataSet_FI
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewTable_DrawingRow() As Table_DrawingRow
-            Return CType(Me.NewRow,Table_DrawingRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Table_DrawingRow(builder)
         End Function
@@ -946,12 +924,6 @@ Partial Public Class DataSet_FI
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent Table_DrawingRowDeleting(Me, New Table_DrawingRowChangeEvent(CType(e.Row,Table_DrawingRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveTable_DrawingRow(ByVal row As Table_DrawingRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

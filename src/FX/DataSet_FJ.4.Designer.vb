@@ -912,28 +912,6 @@ Partial Public Class DataSet_FJ
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddPHOTOTRow(ByVal row As PHOTOTRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddPHOTOTRow(ByVal PhotoNo As Integer, ByVal FolderNo As Integer, ByVal PrintFlg As Integer, ByVal NohinFlg As Integer, ByVal DigestFlg As Integer, ByVal PListNo As Integer, ByVal PhotoFileName As String, ByVal PCol1 As String, ByVal PCol2 As String, ByVal PCol3 As String, ByVal PCol4 As String, ByVal PCol5 As String, ByVal PCol6 As String, ByVal PCol7 As String, ByVal PCol8 As String, ByVal PCol9 As String, ByVal PCol10 As String, ByVal PCol11 As String, ByVal PCol12 As String, ByVal PCol13 As String, ByVal PCol14 As String, ByVal PCol15 As String, ByVal PCol16 As String, ByVal PCol17 As String, ByVal PCol18 As String, ByVal PCol19 As String, ByVal PCol20 As String, ByVal PCol21 As String, ByVal PCol22 As String, ByVal PCol23 As String, ByVal PCol24 As String, ByVal PCol25 As String, ByVal PCol26 As String, ByVal PCol27 As String, ByVal PCol28 As String, ByVal PCol29 As String, ByVal PCol30 As String, ByVal PCol31 As String, ByVal PCol32 As String, ByVal PCol33 As String, ByVal PCol34 As String, ByVal PCol35 As String, ByVal PCol36 As String, ByVal PCol37 As String, ByVal PCol38 As String, ByVal PCol39 As String, ByVal PCol40 As String, ByVal NewPageFlg As String, ByVal DaihyoFlg As Integer) As PHOTOTRow
-            Dim rowPHOTOTRow As PHOTOTRow = CType(Me.NewRow,PHOTOTRow)
-            Dim columnValuesArray() As Object = New Object() {PhotoNo, FolderNo, PrintFlg, NohinFlg, DigestFlg, PListNo, PhotoFileName, PCol1, PCol2, PCol3, PCol4, PCol5, PCol6, PCol7, PCol8, PCol9, PCol10, PCol11, PCol12, PCol13, PCol14, PCol15, PCol16, PCol17, PCol18, PCol19, PCol20, PCol21, PCol22, PCol23, PCol24, PCol25, PCol26, PCol27, PCol28, PCol29, PCol30, PCol31, PCol32, PCol33, PCol34, PCol35, PCol36, PCol37, PCol38, PCol39, PCol40, NewPageFlg, DaihyoFlg}
-            rowPHOTOTRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowPHOTOTRow)
-            Return rowPHOTOTRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByPhotoNo(ByVal PhotoNo As Integer) As PHOTOTRow
-            Return CType(Me.Rows.Find(New Object() {PhotoNo}),PHOTOTRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PHOTOTDataTable = CType(MyBase.Clone,PHOTOTDataTable)
             cln.InitVars
@@ -949,11 +927,6 @@ Partial Public Class DataSet_FJ
     
     Partial Public Class PHOTOTRow
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetPCol10Null()
-            Me(Me.tablePHOTOT.PCol10Column) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -1287,28 +1260,6 @@ Partial Public Class DataSet_FJ
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddFOLDERTRow(ByVal row As FOLDERTRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddFOLDERTRow(ByVal FolderNo As Integer, ByVal FolderMei As String, ByVal FolderType As String, ByVal ParentNo As Integer, ByVal POrder As Integer) As FOLDERTRow
-            Dim rowFOLDERTRow As FOLDERTRow = CType(Me.NewRow,FOLDERTRow)
-            Dim columnValuesArray() As Object = New Object() {FolderNo, FolderMei, FolderType, ParentNo, POrder}
-            rowFOLDERTRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowFOLDERTRow)
-            Return rowFOLDERTRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByFolderNo(ByVal FolderNo As Integer) As FOLDERTRow
-            Return CType(Me.Rows.Find(New Object() {FolderNo}),FOLDERTRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As FOLDERTDataTable = CType(MyBase.Clone,FOLDERTDataTable)
             cln.InitVars
@@ -1350,12 +1301,6 @@ Partial Public Class DataSet_FJ
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewFOLDERTRow() As FOLDERTRow
-            Return CType(Me.NewRow,FOLDERTRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New FOLDERTRow(builder)
         End Function
@@ -1392,12 +1337,6 @@ Partial Public Class DataSet_FJ
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent FOLDERTRowDeleting(Me, New FOLDERTRowChangeEvent(CType(e.Row,FOLDERTRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveFOLDERTRow(ByVal row As FOLDERTRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

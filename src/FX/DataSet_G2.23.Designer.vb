@@ -202,12 +202,6 @@ Partial Public Class DataSet_G2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub Setsin002Null()
-            Me(Me.tablet_0020.sin002Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function Istin010Null() As Boolean
             Return Me.IsNull(Me.tablet_0020.tin010Column)
         End Function
@@ -1349,22 +1343,6 @@ Partial Public Class DataSet_G2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub Addt_0040Row(ByVal row As t_0040Row)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function Addt_0040Row(ByVal tin000 As Byte, ByVal int000 As Integer, ByVal tin001 As Byte, ByVal int001 As Integer, ByVal int002 As Integer, ByVal tin010 As Byte, ByVal tin011 As Byte, ByVal tin012 As Byte, ByVal tin013 As Byte, ByVal tin014 As Byte, ByVal mon010 As Decimal, ByVal mon011 As Decimal, ByVal mon012 As Decimal, ByVal mon013 As Decimal, ByVal mon014 As Decimal, ByVal mon015 As Decimal, ByVal mon016 As Decimal, ByVal mon017 As Decimal, ByVal mon018 As Decimal, ByVal mon019 As Decimal, ByVal dat010 As Date, ByVal dat011 As Date, ByVal dat012 As Date, ByVal dat013 As Date, ByVal dat014 As Date, ByVal sin010 As Short, ByVal sin011 As Short, ByVal sin012 As Short, ByVal sin013 As Short, ByVal sin014 As Short, ByVal int010 As Integer, ByVal int011 As Integer, ByVal int012 As Integer, ByVal int013 As Integer, ByVal int014 As Integer, ByVal vch010 As String, ByVal vch011 As String, ByVal vch012 As String, ByVal vch013 As String, ByVal vch014 As String, ByVal vch015 As String, ByVal vch016 As String, ByVal vch017 As String, ByVal vch018 As String, ByVal vch019 As String, ByVal vch020 As String, ByVal vch021 As String, ByVal vch022 As String, ByVal vch023 As String, ByVal vch024 As String, ByVal tex010 As String, ByVal tex011 As String, ByVal tex012 As String, ByVal tex013 As String, ByVal tex014 As String, ByVal rea010 As Single, ByVal rea011 As Single, ByVal rea012 As Single, ByVal rea013 As Single, ByVal rea014 As Single) As t_0040Row
-            Dim rowt_0040Row As t_0040Row = CType(Me.NewRow,t_0040Row)
-            Dim columnValuesArray() As Object = New Object() {tin000, int000, tin001, int001, int002, tin010, tin011, tin012, tin013, tin014, mon010, mon011, mon012, mon013, mon014, mon015, mon016, mon017, mon018, mon019, dat010, dat011, dat012, dat013, dat014, sin010, sin011, sin012, sin013, sin014, int010, int011, int012, int013, int014, vch010, vch011, vch012, vch013, vch014, vch015, vch016, vch017, vch018, vch019, vch020, vch021, vch022, vch023, vch024, tex010, tex011, tex012, tex013, tex014, rea010, rea011, rea012, rea013, rea014}
-            rowt_0040Row.ItemArray = columnValuesArray
-            Me.Rows.Add(rowt_0040Row)
-            Return rowt_0040Row
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function FindBytin000int000tin001int001int002(ByVal tin000 As Byte, ByVal int000 As Integer, ByVal tin001 As Byte, ByVal int001 As Integer, ByVal int002 As Integer) As t_0040Row
             Return CType(Me.Rows.Find(New Object() {tin000, int000, tin001, int001, int002}),t_0040Row)
         End Function
@@ -1974,12 +1952,6 @@ Partial Public Class DataSet_G2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function Newt_0045Row() As t_0045Row
-            Return CType(Me.NewRow,t_0045Row)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New t_0045Row(builder)
         End Function
@@ -2016,12 +1988,6 @@ Partial Public Class DataSet_G2
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent t_0045RowDeleting(Me, New t_0045RowChangeEvent(CType(e.Row,t_0045Row), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub Removet_0045Row(ByVal row As t_0045Row)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -5175,22 +5141,6 @@ Partial Public Class DataSet_G2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub Addt_0102Row(ByVal row As t_0102Row)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function Addt_0102Row(ByVal tin000 As Byte, ByVal int000 As Integer, ByVal tin001 As Byte, ByVal int001 As Integer, ByVal int002 As Integer, ByVal dat010 As Date, ByVal dat011 As Date, ByVal int010 As Integer, ByVal int011 As Integer, ByVal int020 As Integer, ByVal int021 As Integer, ByVal int022 As Integer, ByVal int023 As Integer, ByVal int024 As Integer, ByVal int025 As Integer, ByVal int026 As Integer, ByVal int027 As Integer, ByVal sin020 As Short, ByVal sin021 As Short, ByVal vch010 As String) As t_0102Row
-            Dim rowt_0102Row As t_0102Row = CType(Me.NewRow,t_0102Row)
-            Dim columnValuesArray() As Object = New Object() {tin000, int000, tin001, int001, int002, dat010, dat011, int010, int011, int020, int021, int022, int023, int024, int025, int026, int027, sin020, sin021, vch010}
-            rowt_0102Row.ItemArray = columnValuesArray
-            Me.Rows.Add(rowt_0102Row)
-            Return rowt_0102Row
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function FindBytin000int000tin001int001int002(ByVal tin000 As Byte, ByVal int000 As Integer, ByVal tin001 As Byte, ByVal int001 As Integer, ByVal int002 As Integer) As t_0102Row
             Return CType(Me.Rows.Find(New Object() {tin000, int000, tin001, int001, int002}),t_0102Row)
         End Function
@@ -5287,12 +5237,6 @@ Partial Public Class DataSet_G2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function Newt_0102Row() As t_0102Row
-            Return CType(Me.NewRow,t_0102Row)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New t_0102Row(builder)
         End Function
@@ -5329,12 +5273,6 @@ Partial Public Class DataSet_G2
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent t_0102RowDeleting(Me, New t_0102RowChangeEvent(CType(e.Row,t_0102Row), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub Removet_0102Row(ByVal row As t_0102Row)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -5408,12 +5346,6 @@ Partial Public Class DataSet_G2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub Setint021Null()
-            Me(Me.tablet_0102.int021Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function Issin020Null() As Boolean
             Return Me.IsNull(Me.tablet_0102.sin020Column)
         End Function
@@ -5429,12 +5361,6 @@ Partial Public Class DataSet_G2
         Public Function Issin021Null() As Boolean
             Return Me.IsNull(Me.tablet_0102.sin021Column)
         End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub Setsin021Null()
-            Me(Me.tablet_0102.sin021Column) = Global.System.Convert.DBNull
-        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -6018,12 +5944,6 @@ Partial Public Class DataSet_G2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub Setint021Null()
-            Me(Me.tablet_0104.int021Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function Issin020Null() As Boolean
             Return Me.IsNull(Me.tablet_0104.sin020Column)
         End Function
@@ -6039,12 +5959,6 @@ Partial Public Class DataSet_G2
         Public Function Issin021Null() As Boolean
             Return Me.IsNull(Me.tablet_0104.sin021Column)
         End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub Setsin021Null()
-            Me(Me.tablet_0104.sin021Column) = Global.System.Convert.DBNull
-        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -6824,22 +6738,6 @@ Partial Public Class DataSet_G2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddTable_KouteihyouRow(ByVal row As Table_KouteihyouRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddTable_KouteihyouRow(ByVal tin000 As Byte, ByVal int000 As Integer, ByVal int001 As Integer, ByVal int002 As Integer, ByVal int003 As Integer, ByVal ID1 As Integer, ByVal ID2 As Integer, ByVal ParentID As Integer, ByVal Line As Integer, ByVal Kubun As Integer) As Table_KouteihyouRow
-            Dim rowTable_KouteihyouRow As Table_KouteihyouRow = CType(Me.NewRow,Table_KouteihyouRow)
-            Dim columnValuesArray() As Object = New Object() {tin000, int000, int001, int002, int003, ID1, ID2, ParentID, Line, Kubun}
-            rowTable_KouteihyouRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowTable_KouteihyouRow)
-            Return rowTable_KouteihyouRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function FindBytin000int000int001(ByVal tin000 As Byte, ByVal int000 As Integer, ByVal int001 As Integer) As Table_KouteihyouRow
             Return CType(Me.Rows.Find(New Object() {tin000, int000, int001}),Table_KouteihyouRow)
         End Function
@@ -7375,21 +7273,9 @@ Partial Public Class DataSet_G2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub Setsin002Null()
-            Me(Me.tablet_0010.sin002Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function Issin003Null() As Boolean
             Return Me.IsNull(Me.tablet_0010.sin003Column)
         End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub Setsin003Null()
-            Me(Me.tablet_0010.sin003Column) = Global.System.Convert.DBNull
-        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -7517,11 +7403,6 @@ Partial Public Class DataSet_G2
             Return Me.IsNull(Me.tablet_0010.sin021Column)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub Setsin021Null()
-            Me(Me.tablet_0010.sin021Column) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>

@@ -242,28 +242,6 @@ Partial Public Class T_HanyoDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddT_HanyoRow(ByVal row As T_HanyoRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddT_HanyoRow(ByVal ID As Integer, ByVal Keiretu As String, ByVal Kubun As String, ByVal Name As String, ByVal Name2 As String, ByVal Suti As Decimal, ByVal Suti2 As Decimal, ByVal Suti3 As Decimal, ByVal Biko As String) As T_HanyoRow
-            Dim rowT_HanyoRow As T_HanyoRow = CType(Me.NewRow,T_HanyoRow)
-            Dim columnValuesArray() As Object = New Object() {ID, Keiretu, Kubun, Name, Name2, Suti, Suti2, Suti3, Biko}
-            rowT_HanyoRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowT_HanyoRow)
-            Return rowT_HanyoRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByID(ByVal ID As Integer) As T_HanyoRow
-            Return CType(Me.Rows.Find(New Object() {ID}),T_HanyoRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As T_HanyoDataTable = CType(MyBase.Clone,T_HanyoDataTable)
             cln.InitVars
@@ -317,12 +295,6 @@ Partial Public Class T_HanyoDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewT_HanyoRow() As T_HanyoRow
-            Return CType(Me.NewRow,T_HanyoRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New T_HanyoRow(builder)
         End Function
@@ -359,12 +331,6 @@ Partial Public Class T_HanyoDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent T_HanyoRowDeleting(Me, New T_HanyoRowChangeEvent(CType(e.Row,T_HanyoRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveT_HanyoRow(ByVal row As T_HanyoRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -27,62 +27,44 @@ Public Class frmProgress
         End Get
     End Property
 
-    Public Property ProgressMax As Integer
-        Get
-            Return pgbProgress.Maximum
-        End Get
+    Public WriteOnly Property ProgressMax As Integer
         Set(ByVal value As Integer)
             pgbProgress.Maximum = value
         End Set
     End Property
 
-    Public Property ProgressMin As Integer
-        Get
-            Return pgbProgress.Minimum
-        End Get
+    Public WriteOnly Property ProgressMin As Integer
         Set(ByVal value As Integer)
             pgbProgress.Minimum = value
         End Set
     End Property
 
-    Public Property ProgressValue As Integer
-        Get
-            Return pgbProgress.Value
-        End Get
+    Public WriteOnly Property ProgressValue As Integer
         Set(ByVal value As Integer)
-            pgbProgress.Value = Math.Min(Math.Max(value, pgbProgress.Minimum), pgbProgress.Maximum)
+            pgbProgress.Value = value
         End Set
     End Property
 
-    Public Property ProgressMsg As String
-        Get
-            Return lblProgress.Text
-        End Get
+    Public WriteOnly Property ProgressMsg As String
         Set(ByVal value As String)
             lblProgress.Text = value
         End Set
     End Property
 
-    Public Property MainMsg As String
-        Get
-            Return lblMain.Text
-        End Get
+    Public WriteOnly Property MainMsg As String
         Set(ByVal value As String)
             lblMain.Text = value
         End Set
     End Property
 
-    Public Property SubMsg As String
-        Get
-            Return lblSub.Text
-        End Get
+    Public WriteOnly Property SubMsg As String
         Set(ByVal value As String)
             lblSub.Text = value
         End Set
     End Property
 
     Public Sub PerformStep()
-        If pgbProgress.Value < pgbProgress.Maximum Then pgbProgress.PerformStep()
+        pgbProgress.PerformStep()
     End Sub
 
     Private Sub btnAbort_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAbort.Click

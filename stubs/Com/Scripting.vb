@@ -10,30 +10,16 @@ Namespace Scripting
             _keys.Add(Key)
         End Sub
 
-        Default Public Property Item(ByVal Key As Object) As Object
+        Default Public ReadOnly Property Item(ByVal Key As Object) As Object
             Get
                 Dim value As Object = Nothing
                 _items.TryGetValue(Key, value)
                 Return value
             End Get
-            Set(ByVal value As Object)
-                If Not _items.ContainsKey(Key) Then _keys.Add(Key)
-                _items(Key) = value
-            End Set
         End Property
-
-        Public Function Exists(ByVal Key As Object) As Boolean
-            Return _items.ContainsKey(Key)
-        End Function
 
         Public Function Keys() As Object()
             Return _keys.ToArray()
         End Function
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _keys.Count
-            End Get
-        End Property
     End Class
 End Namespace

@@ -70,20 +70,12 @@ Namespace System.Data.OleDb
             Throw New NotSupportedException()
         End Sub
 
-        Public Shadows Function BeginTransaction() As OleDbTransaction
+        Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As DbTransaction
             Return New OleDbTransaction(Me, Sqlite.BeginTransaction())
         End Function
 
-        Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As DbTransaction
-            Return BeginTransaction()
-        End Function
-
-        Public Shadows Function CreateCommand() As OleDbCommand
-            Return New OleDbCommand() With {.Connection = Me}
-        End Function
-
         Protected Overrides Function CreateDbCommand() As DbCommand
-            Return CreateCommand()
+            Return New OleDbCommand() With {.Connection = Me}
         End Function
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)

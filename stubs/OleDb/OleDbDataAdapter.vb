@@ -11,10 +11,6 @@ Namespace System.Data.OleDb
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal selectCommand As OleDbCommand)
-            Me.SelectCommand = selectCommand
-        End Sub
-
         ' DbDataAdapter reads the commands through IDbDataAdapter, so each setter hands them on.
         Public Shadows Property SelectCommand As OleDbCommand
             Get

@@ -9,19 +9,11 @@ Namespace System.Data.OleDb
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType)
-            ParameterName = name
-            OleDbType = dataType
-        End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal sourceColumn As String)
-            Me.New(name, dataType)
+        Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal sourceColumnNullMapping As Boolean, ByVal value As Object)
+            Me.ParameterName = parameterName
+            Me.OleDbType = dbType
             Me.Size = size
             Me.SourceColumn = sourceColumn
-        End Sub
-
-        Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal sourceColumnNullMapping As Boolean, ByVal value As Object)
-            Me.New(parameterName, dbType, size, sourceColumn)
             Me.Direction = direction
             Me.SourceVersion = sourceVersion
             Me.SourceColumnNullMapping = sourceColumnNullMapping
@@ -54,13 +46,10 @@ Namespace System.Data.OleDb
             Return value
         End Function
 
-        Default Public Shadows Property Item(ByVal index As Integer) As OleDbParameter
+        Default Public Shadows ReadOnly Property Item(ByVal index As Integer) As OleDbParameter
             Get
                 Return _items(index)
             End Get
-            Set(ByVal value As OleDbParameter)
-                _items(index) = value
-            End Set
         End Property
 
         Public Overloads Overrides Function Add(ByVal value As Object) As Integer

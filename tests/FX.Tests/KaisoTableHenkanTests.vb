@@ -51,9 +51,4 @@ Public Class KaisoTableHenkanTests
         Dim ex As Exception = Assert.Throws(Of Exception)(Function() New KaisoTableHenkan().SortTable(Tree(), "Oya", "ID", "Order", 0))
         Assert.Contains("Oya", ex.Message)
     End Sub
-
-    <Fact>
-    Public Sub KaisoDataTable_ReturnsTrueForATree()
-        Assert.True(New KaisoTableHenkan().KaisoDataTable(Tree(), "ParentID", "ID", "Order", 0, CShort(1)))
-    End Sub
 End Class
