@@ -81,7 +81,7 @@ Public Class DataManager_FI
 
             If strCDTFilePath.Length > 0 Then
                 If System.IO.File.Exists(strCDTFilePath) Then
-                    If (System.IO.Path.GetExtension(strCDTFilePath) = ".cdt") Then
+                    If String.Equals(System.IO.Path.GetExtension(strCDTFilePath), ".cdt", StringComparison.OrdinalIgnoreCase) Then
                         xmldoc_FI = XDocumentGet(strCDTFilePath)
                         ' Only an existing file with the .cdt extension is parsed. It counts as
                         ' valid only when some Version element exists.
@@ -180,6 +180,7 @@ Public Class DataManager_FI
             '写真レベル枝番号
             'INDEX項目まで追加
             Call PhotoKaisouFolderData(element_Index, tbl_photo, int_ID1, int_ParentID, dic_kaisou, dic_kaisouLine, KoujiMeiKomokuList())
+            Dim int_IndexParentID As Integer = int_ParentID
 
 
             ' Matches item elements whose direct parent is a group named "picture", anywhere below
@@ -199,6 +200,7 @@ Public Class DataManager_FI
                 '名称があるものだけ追加
                 If strMeisyo IsNot Nothing AndAlso strMeisyo.Length > 0 Then
                     '階層までを作成()
+                    int_ParentID = int_IndexParentID
                     Call PhotoKaisouFolderData(el_photo, tbl_photo, int_ID1, int_ParentID, dic_kaisou, dic_kaisouLine, KaisouZokuseiKomokuGet(tbl_photo.TableName))
                     '項目追加
                     int_ID1 += 1

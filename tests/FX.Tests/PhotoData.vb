@@ -26,12 +26,17 @@ Friend Module PhotoData
         Return csa
     End Function
 
-    ''' <summary>A .cdt file: project 道路工事, one photo P1.JPG of 施工状況; without CALSMODE when calsMode is False.</summary>
-    Friend Function CreateCdt(Optional ByVal calsMode As Boolean = True) As String
+    ''' <summary>
+    ''' A .cdt file: project 道路工事, one photo P1.JPG, P2.JPG ... of each kind (写真区分, 施工状況 when none is
+    ''' given); without CALSMODE when calsMode is False.
+    ''' </summary>
+    Friend Function CreateCdt(Optional ByVal calsMode As Boolean = True, Optional ByVal kinds As String() = Nothing) As String
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "fi_" & Guid.NewGuid().ToString("N") & ".cdt")
+        Dim items As String = String.Concat(If(kinds, {"施工状況"}).Select(Function(kind, n) String.Format(
+            "<item><property komoku=""元のファイル名"" Value=""P{0}.JPG"" /><property komoku=""写真ファイルパス"" Value=""PHOTO/PIC"" />" &
+            "<property komoku=""写真区分"" Value=""{1}"" /><property komoku=""撮影年月日"" Value=""2026-04-01"" /></item>", n + 1, kind)))
         IO.File.WriteAllText(path, "<CDT><Version " & If(calsMode, "CALSMODE=""1""", "") & " /><Index><property komoku=""工事名称"" Value=""道路工事"" /></Index>" &
-                                   "<Photo><group name=""picture""><item><property komoku=""元のファイル名"" Value=""P1.JPG"" /><property komoku=""写真ファイルパス"" Value=""PHOTO/PIC"" />" &
-                                   "<property komoku=""写真区分"" Value=""施工状況"" /><property komoku=""撮影年月日"" Value=""2026-04-01"" /></item></group></Photo></CDT>")
+                                   "<Photo><group name=""picture"">" & items & "</group></Photo></CDT>")
         Return path
     End Function
 End Module

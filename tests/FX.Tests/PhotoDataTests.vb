@@ -62,6 +62,16 @@ Public Class DataManager_FITests
     End Sub
 
     <Fact>
+    Public Sub DataRead_PutsEachPhotoKindUnderTheProject()
+        Dim ds As DataSet = Nothing
+
+        Assert.True(New DataManager_FI().DataRead(ds, New Dictionary(Of String, Object) From {{"データベースパス", PhotoData.CreateCdt(kinds:={"施工状況", "品質管理"})}}))
+
+        Dim folders = ds.Tables("Table_Photo").Select("Kubun = 0").Select(Function(r) String.Format("{0}:{1}:{2}", r("ID1"), r("ParentID"), r("Meisyo"))).ToArray()
+        Assert.Equal({"1:0:道路工事", "2:1:施工状況", "7:1:品質管理"}, folders)
+    End Sub
+
+    <Fact>
     Public Sub DataReadCheck_IsFalseWithoutCalsMode()
         Dim manager As New DataManager_FI()
         Assert.True(manager.DataReadCheck(New Dictionary(Of String, Object) From {{"データベースパス", PhotoData.CreateCdt()}}))
