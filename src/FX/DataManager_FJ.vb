@@ -354,7 +354,7 @@ Public Class DataManager_FJ
             If Not System.IO.File.Exists(strPhotoDBFilePath) Then
                 flag = False
                 MsgBox("csaファイルが存在しません。パスが正しいか確認して下さい", MsgBoxStyle.Exclamation, "確認")
-            ElseIf System.IO.Path.GetExtension(strPhotoDBFilePath) = ".csa" Then
+            ElseIf String.Equals(System.IO.Path.GetExtension(strPhotoDBFilePath), ".csa", StringComparison.OrdinalIgnoreCase) Then
                 doc = XDocumentGet(strPhotoDBFilePath)
                 If doc.Descendants("CalStudioAlbum").Count = 0 Then
                     Throw New ApplicationException(String.Format("ファイル:{0}はキャルスタジオのcsaファイルではありません。", strPhotoDBFilePath))
@@ -377,7 +377,7 @@ Public Class DataManager_FJ
             End If
             ' The missing-subfolder lines are collected first, and the mdb line is appended after
             ' them so that one message lists everything absent.
-            If Not flag Then
+            If ls_strNashiFolder.Count > 0 Then
 
                 mes = "サブフォルダ："
                 For Each s As String In ls_strNashiFolder
@@ -392,7 +392,7 @@ Public Class DataManager_FJ
                 mes = mes & "mdbファイル：" & strFolder & strPhotoDBName & ".mdb" & vbCrLf
             End If
 
-            If Not flag Then
+            If mes.Length > 0 Then
                 MsgBox(mes & "がありません。確認して下さい", MsgBoxStyle.Exclamation, "確認")
             End If
 
