@@ -526,7 +526,7 @@ Namespace FX
                             If dr_t0010.sin003 = -1 Then
                                 shoGroup2 = dr_t0010.sin002   'sin002に内容あり、sin003はあり Group=sin02
                                 intTab = TableTemplate_TabIDGet(tbl_t0010, shoGroup2)             'ID1        rowPearntとする
-                                strTabMei = TableTemplate_TabMeiGet(tbl_t0010, shoGroup2)         'VarLine
+                                strTabMei = TableTemplate_TabMeiGet(tbl_t0010, intTab)         'VarLine
                                 'sin002,sin003ともにあり
                                 TableTemplate_Group(tbl, dr_t0010, intTab, strTabMei, tbl_t0010, strCurrentPath)
                             Else
