@@ -79,6 +79,7 @@ Partial Public Class DataManager_GI
             Dim dtKaisouKihon As DataSet_GI.Table_KaisouKihonDataTable
             Dim dtT031 As DataSet_GI.T031DataTable
             Dim intID1 As Integer
+            Dim blnData As Boolean = False
 
             ' Both tables are filled in full; picking top-level rows and their branches happens in
             ' memory below.
@@ -94,6 +95,7 @@ Partial Public Class DataManager_GI
             ' rows stay in the table without company data or branch values.
             For Each drKaisouKihon As DataSet_GI.Table_KaisouKihonRow In dtKaisouKihon.Where(Function(a) a.Kubun = 1 AndAlso a.IsT030_L000Null = False)
                 Dim iL000 As Integer = drKaisouKihon.T030_L000
+                blnData = True
                 'ユーザー情報追加
                 Call GIUserDataAdd(drKaisouKihon)
 
@@ -114,11 +116,11 @@ Partial Public Class DataManager_GI
             Next
             '引数でnewしたデータセットにads_DataSet_GIのテーブルを移し変える。（将来的にはでデータセット毎移し変えるだけの想定）
             ds = ads_DataSet_GI
+            ' Returns True only when at least one top-level row was found.
+            Return blnData
         Catch ex As Exception
             Throw
         End Try
-        ' Returns True whenever no exception occurs, even when no row matched.
-        Return True
     End Function
 
     '***************************************************************************************************
@@ -323,11 +325,10 @@ Partial Public Class DataManager_GI
 
             dr.Item("TukekaeCode") = strTukekaeCode
             ' With no code in M900, T040_A004M900 falls back to T040_A004, and TukekaeCode is
-            ' replaced by T040_A004 only when the A006 text is a substring of "AC", i.e. "AC",
-            ' "A", "C" or an empty value.
+            ' replaced by T040_A004 only when the one-letter A006 code is A or C.
             If strTukekaeCode.Length = 0 Then
                 dr.Item("T040_A004M900") = dr.Item("T040_A004")
-                If strCode.Contains(dr.Item("T040_A006").ToString) Then
+                If dr.Item("T040_A006").ToString.Length > 0 AndAlso strCode.Contains(dr.Item("T040_A006").ToString) Then
                     dr.Item("TukekaeCode") = dr.Item("T040_A004")
                 End If
             Else
