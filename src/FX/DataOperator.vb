@@ -364,7 +364,8 @@ Public MustInherit Class DataOperator
             '一時ファイルに保存
             xdoc.Save(path)
             '一時ファイルをロード
-            ret.load(path)
+            ret.async = False
+            If Not ret.load(path) Then Throw New Exception("XDocumnet変換エラー")
         Catch ex As Exception
             Throw New Exception("XDocumnet変換エラー", ex)
         Finally

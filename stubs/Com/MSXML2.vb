@@ -1,8 +1,10 @@
 ' Stand-in for the COM class MSXML2.DOMDocument (msxml), which this machine lacks:
-' load(path) and the loaded document's XML text, on System.Xml.
+' async, load(path) and the loaded document's XML text, on System.Xml (loading is always synchronous).
 Namespace MSXML2
     Public Class DOMDocument
         Private ReadOnly _document As New System.Xml.XmlDocument
+
+        Public Property async As Boolean
 
         Public Function load(ByVal xmlSource As Object) As Boolean
             Try
