@@ -36,7 +36,7 @@ Namespace FX
             '---現在の積算データを引き継いでインスタンスを作成------------------
             If strDataBasePath = "" Then strDataBasePath = SelectFile("")
             If strDataBasePath.Length > 0 Then
-                Call ds.DataSelectGet(datSet, strDataBasePath)
+                If Not ds.DataSelectGet(datSet, strDataBasePath) AndAlso intDataID > -1 Then Return False
                 ' For example, intDataID 5 sets frmView to -1, so the tree is skipped and only the
                 ' detail step runs. intDataID -1 sets frmView to 0, so the tree form opens first.
                 If intDataID > -1 Then
@@ -50,6 +50,7 @@ Namespace FX
                         Do
                             ' Assigning to the WithEvents field frmTV is what connects
                             ' frmTV_DataSelectGetRetry to the current form instance.
+                            If frmTV IsNot Nothing Then frmTV.Dispose()
                             frmTV = Nothing
                             frmTV = New frmTreeview_GI
                             frmTV.DataBasePath = Me.str_DataBasePath
@@ -71,6 +72,7 @@ Namespace FX
                         datSet = frmTV.TreeDataSet
 
                         'メモリの解放
+                        frmTV.Dispose()
                         frmTV = Nothing
                         blnDialog = True
                     Else
@@ -143,6 +145,7 @@ Namespace FX
                             ' accepted (-1) or whether control returns to the tree.
                             intRtn = frmSekisan.Cancel
                             'メモリの解放
+                            frmSekisan.Dispose()
                             frmSekisan = Nothing
                         End If
 
