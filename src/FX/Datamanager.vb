@@ -104,7 +104,7 @@ Public MustInherit Class DataManager
 
         Try
 
-            fs = New IO.FileStream(strFile, IO.FileMode.Open)
+            fs = New IO.FileStream(strFile, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
 
             xr = New Xml.XmlTextReader(fs)
             ' With no resolver, external DTDs or entities that the file references are not fetched
