@@ -250,11 +250,10 @@ Partial Public Class skTreeviewClaClass
                         ' strNodePath is shared ByRef with the recursive call, so the path is cut
                         ' back with ParentPath before returning to the level above.
                         strNodePath = skWinConTV.ParentPath(strNodePath)
-                        ' Leaving here ends the walk, so siblings after a 図面階層 element are not
-                        ' visited in this call.
-                        Exit Sub
+                        ' The walk then continues with the siblings after this 図面階層 element.
+                        nodx = nodx.NextSibling
                     Case Else
-                        Stop
+                        nodx = nodx.NextSibling
                 End Select
             End While
 
@@ -422,8 +421,8 @@ Partial Public Class skTreeviewClaClass
         drs = From dr In dt
             Where dr.Item("ParentID") = 0
         Order By dr.Item("ID1")
-        ' CopyToDataTable throws InvalidOperationException when no drawing row passes the filter.
-        Dim dt_zumen As System.Data.DataTable = drs.CopyToDataTable
+        ' When no drawing row passes the filter, an empty table with the same columns is used.
+        Dim dt_zumen As System.Data.DataTable = If(drs.Any(), drs.CopyToDataTable, dt.Clone)
         ' Hands over both the full drawing table and the filtered, sorted copy, together with the
         ' shared count and the 図面/図面 prefix.
         Zumen_FX_dt_Meisai_Analysis(dt, strAllElement, dt_zumen, count, strBetsuElement)
