@@ -226,6 +226,8 @@ Public Class frmTreeviewCalSub
    Private Sub btnFill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFill.Click
 
       PimageKakudai.Image = Picture2.Image
+      If _rotatedImage IsNot Nothing Then _rotatedImage.Dispose()
+      _rotatedImage = Nothing
       PimageKakudai.Dock = System.Windows.Forms.DockStyle.None
 
       PimageKakudai.Height = SplitContainer1.Panel1.Height
@@ -246,7 +248,7 @@ Public Class frmTreeviewCalSub
       Dim _Image As New Bitmap(Picture2.Image)
       _Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
 
-      PimageKakudai.Image = _Image
+      SetRotatedImage(_Image)
 
    End Sub
 
@@ -254,14 +256,23 @@ Public Class frmTreeviewCalSub
       Dim _Image As New Bitmap(Picture2.Image)
       _Image.RotateFlip(RotateFlipType.Rotate180FlipNone)
 
-      PimageKakudai.Image = _Image
+      SetRotatedImage(_Image)
    End Sub
 
    Private Sub btnKaiten270_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKaiten270.Click
       Dim _Image As New Bitmap(Picture2.Image)
       _Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
 
-      PimageKakudai.Image = _Image
+      SetRotatedImage(_Image)
+   End Sub
+
+   Private _rotatedImage As Bitmap
+
+   Private Sub SetRotatedImage(ByVal newImage As Bitmap)
+      Dim oldImage As Bitmap = _rotatedImage
+      _rotatedImage = newImage
+      PimageKakudai.Image = newImage
+      If oldImage IsNot Nothing Then oldImage.Dispose()
    End Sub
 
 End Class
