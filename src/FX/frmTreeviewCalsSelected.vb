@@ -199,7 +199,6 @@ Public Class frmTreeviewCalsSelected
         Next
     End Sub
     Private Sub PText1_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
-        Stop
         ' The index comes from the last six characters of the control name, so a name ending in
         ' "000012" gives 12; a name shorter than six characters throws.
         Dim index As Integer = CInt(sender.name.Substring(Len(sender.name) - 6))
@@ -209,7 +208,6 @@ Public Class frmTreeviewCalsSelected
         skTVCC.getContoRol(index, tabIndex1, tabIndex2, intWinNum)
     End Sub
     Private Sub Pbutton1_click(ByVal sender As Object, ByVal e As EventArgs)
-        Stop
         Dim index As Integer = CInt(sender.name.Substring(Len(sender.name) - 6))
         Dim TabIndex1 As Integer
         Dim tabIndex2 As Integer
@@ -218,7 +216,6 @@ Public Class frmTreeviewCalsSelected
 
     End Sub
     Private Sub PCheck1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
-        Stop
         Dim index As Integer = CInt(sender.name.Substring(Len(sender.name) - 6))
         Dim tabIndex1 As Integer
         Dim tabIndex2 As Integer
