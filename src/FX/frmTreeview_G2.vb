@@ -166,10 +166,9 @@ Public Class frmTreeview_G2
     End Sub
 
     Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
-        Dim dt As DataTable = CType(DataGridView1.DataSource, DataTable)
-        ' Takes the record number from the table row at the grid's current row index; with no
+        ' Takes the record number from the data row bound to the grid's current row; with no
         ' current row, the click throws before any setting is saved.
-        DataID = dt.Rows(DataGridView1.CurrentRow.Index)("t_0020_int000")
+        DataID = CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView)("t_0020_int000")
         m_Cancel = True
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Dim skControls As New skControls

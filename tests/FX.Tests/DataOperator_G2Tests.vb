@@ -29,6 +29,25 @@ Public Class DataOperator_G2Tests
     End Sub
 
     <Fact>
+    Public Sub DataGet_OpensTheRowChosenInTheSortedGrid()
+        Dim dic As Dictionary(Of String, Object) = Parameters(G2Database.Create())
+        Dialogs.AnswerNext(Of frmTreeview_G2)(
+            Sub(form)
+                form.TreeView1.SelectedNode = form.TreeView1.Nodes(0)
+                ' 明細表示 > なし lists the projects 100 and 110 of the whole tree; sorted by 工事No, 110 comes first.
+                form.chxTaisyo.Checked = True
+                form.cbxSeparater.Text = "なし"
+                form.DataGridView1.Sort(form.DataGridView1.Columns("t_0020_int000"), System.ComponentModel.ListSortDirection.Descending)
+                form.DataGridView1.CurrentCell = form.DataGridView1.Rows(0).Cells("t_0036_vch001")
+                form.btnOpen.PerformClick()
+            End Sub)
+
+        Assert.True(New DataOperator_G2().DataGet(Nothing, dic))
+
+        Assert.Equal(110, dic("工事No"))
+    End Sub
+
+    <Fact>
     Public Sub DataGet_CancelReturnsFalse()
         Dim xml As XDocument = Nothing
         Dialogs.AnswerNext(Of frmTreeview_G2)(Sub(form) form.btnCancel.PerformClick())
