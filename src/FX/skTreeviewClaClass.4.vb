@@ -137,9 +137,10 @@ Partial Public Class skTreeviewClaClass
             ' A path row adds nothing, because the path is taken from the parent row.
             Case "パス"
             Case Else
-                ' An unknown name shows a message but writes no key. The check below still appends
-                ' "=value;" for it.
+                ' An unknown name shows a message but writes no key. It then returns, so no
+                ' "=value;" is appended for it.
                 MessageBox.Show("予期しないノード" & row("dataName").Trim.ToLower & "があります")
+                Exit Sub
         End Select
         ' InStr is zero only when dataName is not part of "ラスター パス", so raster and path rows get
         ' no value.
