@@ -54,7 +54,7 @@ INSERT INTO T_Hanyo (ID, Keiretu, Kubun, Name, Name2, Suti, Suti2, Suti3) VALUES
     (3, 'frmTreeviewCals', '表示枚数', '16枚', '16枚', 4, 4, 1),
     (4, 'frmTreeviewCals', '表示枚数', '25枚', '25枚', 5, 5, 0),
     (11, 'frmTreeviewCals', '表示枚数選択', '4枚', '4枚s', 2, 2, 3),
-    (12, 'frmTreeviewCals', '表示枚数選択', '9枚', '9枚s', 3, 3, 1),
+    (12, 'frmTreeviewCals', '表示枚数選択', '9枚', '9枚s', 3, 3, 2),
     (13, 'frmTreeviewCals', '表示枚数選択', '16枚', '16枚s', 4, 4, 1),
     (14, 'frmTreeviewCals', '表示枚数選択', '25枚', '25枚s', 5, 5, 0);
 

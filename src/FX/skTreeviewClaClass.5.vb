@@ -89,7 +89,7 @@ Partial Public Class skTreeviewClaClass
         m_dicPointSize.Add(LCase("3s_panel1"), "height=130,width=140,Visible = True")
         m_dicPointSize.Add(LCase("3s_labelp"), "top=1,left=1,height=13,width=1,Visible = True")
 
-        m_dicPointSize.Add("9枚s", "intTate = 3,intYoko = 3,intSoeji = 1,intKaishi=1000,intyososu = 9")
+        m_dicPointSize.Add("9枚s", "intTate = 3,intYoko = 3,intSoeji = 2,intKaishi=1000,intyososu = 9")
         m_dicPointSize.Add(LCase("2s_text1"), "top=1,left=2,height=1,width=1,Visible = false")
         m_dicPointSize.Add(LCase("2s_button1"), "top=1,left=2,height=1,width=1,text="",Visible = false")
         m_dicPointSize.Add(LCase("2s_label1"), "top=80,left=2,height=30,width=150,Visible = True")
@@ -141,13 +141,13 @@ Partial Public Class skTreeviewClaClass
         If IsNumeric(intYososu) = False Then
             intYososu = 0
         End If
-        ' The number of rows needed is Int(count / columns) + 1. For example, with 3 columns and 3
-        ' rows, 8 photos give Int(8/3)+1 = 3, which fits on one page, so Maximum becomes 1. 20
-        ' photos give Int(20/3)+1 = 7, so Maximum becomes 7.
-        If Int(intYososu / SNW.intYoko) + 1 <= SNW.intTate Then
+        ' The number of rows needed is Int((count + columns - 1) / columns). For example, with 3
+        ' columns and 3 rows, 8 photos give Int(10/3) = 3, which fits on one page, so Maximum
+        ' becomes 1. 20 photos give Int(22/3) = 7, so Maximum becomes 7.
+        If Int((intYososu + SNW.intYoko - 1) / SNW.intYoko) <= SNW.intTate Then
             VScroll.Maximum = 1
         Else
-            VScroll.Maximum = Int(intYososu / SNW.intYoko) + 1
+            VScroll.Maximum = Int((intYososu + SNW.intYoko - 1) / SNW.intYoko)
         End If
 
         '最小値設定
