@@ -228,32 +228,34 @@ Partial Public Class skTreeviewClaClass
     Sub TreeView1AfterCheck(ByRef Vscroll As VScrollBar, intYoko As Integer, intTate As Integer _
                             , nodX As TreeNode, strRootPath As String, dicFlag_Check As Dictionary(Of String, String))
         ' Setting Checked on nodes below raises AfterCheck again; this flag marks the cascade so
-        ' handlers can ignore those events, and without a Try block an exception leaves it at 1.
+        ' handlers can ignore those events, and it is reset even when an exception occurs.
         m_intEventF = 1
+        Try
 
+            Dim dicFlag As New Dictionary(Of String, String)
+            ' The requested state comes from the node as the user just left it.
+            dicFlag.Add("check", IIf(nodX.Checked, "1", "0"))
+            NodeCheckAll(Vscroll, intYoko, intTate, nodX, dicFlag, strRootPath, dicFlag_Check)
 
-        Dim dicFlag As New Dictionary(Of String, String)
-        ' The requested state comes from the node as the user just left it.
-        dicFlag.Add("check", IIf(nodX.Checked, "1", "0"))
-        NodeCheckAll(Vscroll, intYoko, intTate, nodX, dicFlag, strRootPath, dicFlag_Check)
+            ' NodeCheckAll may add a "filesize" entry to the shared dictionary; clearing it means only
+            ' the check flag is written into ancestors.
+            dicFlag.Clear()
+            dicFlag.Add("check", "0")
+            ' Unchecking walks up and clears every ancestor, while checking only turns on ancestors
+            ' whose children are all checked.
+            If nodX.Checked = False Then
+                PNodeChckOff(Vscroll, intYoko, intTate, nodX, dicFlag)
+            End If
 
-        ' NodeCheckAll may add a "filesize" entry to the shared dictionary; clearing it means only
-        ' the check flag is written into ancestors.
-        dicFlag.Clear()
-        dicFlag.Add("check", "0")
-        ' Unchecking walks up and clears every ancestor, while checking only turns on ancestors
-        ' whose children are all checked.
-        If nodX.Checked = False Then
-            PNodeChckOff(Vscroll, intYoko, intTate, nodX, dicFlag)
-        End If
+            dicFlag.Clear()
+            dicFlag.Add("check", "1")
+            If nodX.Checked = True Then
+                PNodeChckOn(Vscroll, intYoko, intTate, nodX, dicFlag)
+            End If
 
-        dicFlag.Clear()
-        dicFlag.Add("check", "1")
-        If nodX.Checked = True Then
-            PNodeChckOn(Vscroll, intYoko, intTate, nodX, dicFlag)
-        End If
-
-        m_intEventF = 0
+        Finally
+            m_intEventF = 0
+        End Try
 
     End Sub
 
@@ -335,6 +337,7 @@ Partial Public Class skTreeviewClaClass
                     dicFlag("filesize") = CStr(lngFileSize)
                 End If
                 skTreeviewClass.NodePrmSet(nodX, dicFlag)
+                dicFlag.Remove("filesize")
             ElseIf IsNumeric(objFileSize) = True Then
                 lngFileSize = CLng(objFileSize)
             Else
@@ -437,7 +440,7 @@ Partial Public Class skTreeviewClaClass
     End Sub
 
     ''' <summary>
-    ''' Each step first checks that all children of the current node are checked before moving up,
+    ''' Each step first checks that all children of the current node's parent are checked before moving up,
     ''' and the walk ends as soon as the current node has no parent.
     ''' </summary>
     Private Sub PNodeChckOn(ByRef Vscroll As VScrollBar, intYoko As Integer, intTate As Integer _
@@ -445,18 +448,15 @@ Partial Public Class skTreeviewClaClass
         If nodX.Parent Is Nothing = True Then Exit Sub
         Dim nodY As TreeNode
 
-        For Each nodY In nodX.Nodes
+        For Each nodY In nodX.Parent.Nodes
             If nodY.Checked = False Then
-                ' This can turn off the node that was just checked if a filter left one of its
-                ' children unchecked; neither the grid nor the Tag is updated for it.
-                nodX.Checked = False
+                ' A sibling left unchecked keeps the parent as it is.
                 Exit Sub
             End If
         Next
 
         nodX = nodX.Parent
-        ' On the next call this parent's own children are examined, so a parent with an unchecked
-        ' sibling is set back to unchecked there.
+        ' On the next call this parent's siblings are examined before its own parent is checked.
         nodX.Checked = True
 
         NodeChckDisp(Vscroll, intYoko, intTate, nodX, dicFlag)
