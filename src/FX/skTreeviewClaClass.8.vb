@@ -47,7 +47,10 @@ Partial Public Class skTreeviewClaClass
 
         ' Vscroll.Value is the 1-based top row and intHyojiS holds the top row from the last
         ' refresh, so an unchanged value means nothing to redraw.
-        If intHyojiS = Vscroll.Value Then Exit Sub
+        If intHyojiS = Vscroll.Value Then
+            m_intEventF = 0
+            Exit Sub
+        End If
 
         ' A shift smaller than intTate - 1 rows reuses the cells already drawn by moving them;
         ' larger jumps, including exactly intTate - 1, redraw every cell in the Else branch.
@@ -80,9 +83,9 @@ Partial Public Class skTreeviewClaClass
                         KomokuCopy(flp, (i * snw.intYoko) + j + snw.intKaishi, (i - Math.Abs(intHyojiS - Vscroll.Value)) * snw.intYoko + j + snw.intKaishi)
                     Next
                 Next
-                ' Clears and redraws cell indexes 0 to d + intYoko - 2. With d = 1 and intYoko = 3
+                ' Clears and redraws cell indexes 0 to d * intYoko - 1. With d = 1 and intYoko = 3
                 ' that is the top row, cells 0..2.
-                For k = 0 To Math.Abs(intHyojiS - Vscroll.Value) - 1 + (snw.intYoko - 1)
+                For k = 0 To Math.Abs(intHyojiS - Vscroll.Value) * snw.intYoko - 1
                     CtlClr1(flp, k + snw.intKaishi)
                     YosoDisp(TV, flp, k, strYoso, Vscroll, snw, strRootPath)
                 Next
