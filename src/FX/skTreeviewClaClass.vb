@@ -343,9 +343,10 @@ Partial Public Class skTreeviewClaClass
         End If
 
         ' An empty level copies the level above it. With 大分類 工事, 写真区分 施工状況, 工種 X and the rest
-        ' empty, the path is 工事/施工状況/X/X/X. If everything is empty, the path is /未設定/未設定/未設定/未設定,
-        ' with a leading slash, because strPath was already taken from the empty level 0 before
-        ' that level was set to 未設定.
+        ' empty, the path is 工事/施工状況/X/X/X. If everything is empty, the path is 未設定/未設定/未設定/未設定/未設定.
+        If strPath_Element(0) = "" Then
+            strPath_Element(0) = "未設定"
+        End If
         strPath = strPath_Element(0)
         For intcnt = 1 To UBound(strPath_Element)
             If strPath_Element(intcnt) = "" Then
@@ -479,16 +480,16 @@ Partial Public Class skTreeviewClaClass
                         Else
                             strElements = strElements & "[改行]" & Chr(13) & "[改行]" & strElement
                         End If
-                        ' The node only moves forward in this branch.
+                        ' The node moves forward to the next sibling.
                         nodx = nodx.NextSibling
                     Case "写真階層"
                         ' The nested level is passed itself, and the recursive call steps into its
-                        ' first child. Exit Sub means no sibling after a nested 写真階層 at this level
-                        ' is read.
+                        ' first child. The siblings after a nested 写真階層 at this level are read
+                        ' as well.
                         Photo_FX_XmlAnalysis(strElements, nodx)
-                        Exit Sub
+                        nodx = nodx.NextSibling
                     Case Else
-                        Stop
+                        nodx = nodx.NextSibling
                 End Select
             Loop
         End If
