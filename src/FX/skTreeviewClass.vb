@@ -262,9 +262,11 @@ Public Class skTreeviewClass
                             Case "ノードフルパス"
                                 dr(c) = "---->" & nodx.FullPath
                             Case Else
-                                ' An unknown separator type breaks into the debugger when the
-                                ' display column is reached.
-                                Debugger.Break()
+                                ' An unknown separator type breaks into the debugger, when one
+                                ' is attached, once the display column is reached.
+                                If Debugger.IsAttached Then
+                                    Debugger.Break()
+                                End If
                         End Select
 
                     ElseIf dcl.DataType Is tyInt Then
@@ -411,13 +413,9 @@ Public Class skTreeviewClass
 
             strArray = Split(strDicLine, ":")
 
-            ' A path without '/' is used alone, without the leaf name; otherwise the name is
-            ' appended, so path a/b with name c gives the segments a, b, c.
-            If InStr(strArray(2), "/") = 0 Then
-                strKeyArray = Split(strArray(2), "/")
-            Else
-                strKeyArray = Split(strArray(2) & "/" & strArray(0), "/")
-            End If
+            ' The name is appended to the folder path, so path a/b with name c gives the
+            ' segments a, b, c.
+            strKeyArray = Split(strArray(2) & "/" & strArray(0), "/")
 
             strValue = strArray(1)
 
@@ -430,8 +428,7 @@ Public Class skTreeviewClass
 
 
             ' A new full path builds or reuses its folder chain from the root; a path equal to the
-            ' previous one adds a sibling leaf under the same folder. A single-segment path adds
-            ' nothing and keeps the remembered path.
+            ' previous one adds a sibling leaf under the same folder.
             If strfullpathOLD <> strfullpathkey Then
                 If Split(strfullpathOLD, "/").Count > 1 Then
                     'parent node key　make all
