@@ -246,27 +246,24 @@ Public Class frmTreeview_GI
     ''' <remarks></remarks>
     Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
 
-        Dim dt As DataTable
-        ' Rows are fetched by the grid's current row index, which matches the table row while the
-        ' grid shows rows in table order.
-        dt = DataGridView1.DataSource
-
+        ' Rows are fetched through the grid's current row's bound item, so the table row read
+        ' stays the one shown even after the grid is sorted.
         If DataGridView1.CurrentRow Is Nothing Then
             MessageBox.Show("設計書が選択されていません。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
 
             '階層の時はＯＫを押しても、無効とする。###1014
 
-            If dt.Rows(DataGridView1.CurrentRow.Index)("Kubun") <> 0 Then
-                If Not dt.Rows(DataGridView1.CurrentRow.Index).IsNull("T030_L000") Then
-                    If dt.Rows(DataGridView1.CurrentRow.Index)("T030_L000") <= 0 Then
+            If CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Row("Kubun") <> 0 Then
+                If Not CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Row.IsNull("T030_L000") Then
+                    If CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Row("T030_L000") <= 0 Then
                         GoTo kaisou
                     End If
                 Else
                     GoTo kaisou
                 End If
 
-                DataID = CInt(dt.Rows(DataGridView1.CurrentRow.Index)("T030_L000"))
+                DataID = CInt(CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Row("T030_L000"))
                 m_Cancel = True
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
                 ' The layout is saved before closing, so the next opening restores it.
