@@ -109,6 +109,7 @@ Class XmlConverter
                 Dim tableName As String = tableDefinition.Attribute(XName.Get("テーブル")).Value
                 Try
                     dt = ds.Tables(tableName)
+                    If dt Is Nothing Then Throw New NullReferenceException()
                 Catch nex As NullReferenceException
                     MsgBox("指定されたテーブル(" & tableName & ")が見当たりません")
                     Return False
@@ -239,10 +240,12 @@ Class XmlConverter
         Dim asm As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly()
         ' The resource name must match exactly, including the prefix and the ".xml" suffix added
         ' above.
-        If asm.GetManifestResourceStream(definitionName) Is Nothing Then
-            MsgBox("XML定義ファイルがありません", vbExclamation)
-            Return definition
-        End If
+        Using checkStream As System.IO.Stream = asm.GetManifestResourceStream(definitionName)
+            If checkStream Is Nothing Then
+                MsgBox("XML定義ファイルがありません", vbExclamation)
+                Return definition
+            End If
+        End Using
         Dim stream As System.IO.Stream = asm.GetManifestResourceStream(definitionName)
         Dim bin As System.IO.BinaryReader = New System.IO.BinaryReader(stream)
         ' The whole resource is read as bytes and passed to GetCode. The code page of the Encoding
