@@ -212,13 +212,13 @@ Public Class frmTreeview_GI_Sub
             ' Each Y column decides whether an option is shown, and its A column gives the
             ' option's label. A hidden option keeps its Checked state.
             _Option_0.Visible = dataRow1("T030_Y010")
-            If _Option_0.Visible Then _Option_0.Text = dataRow1("T030_A010")
+            If CBool(dataRow1("T030_Y010")) Then _Option_0.Text = dataRow1("T030_A010")
             _Option_1.Visible = dataRow1("T030_Y011")
-            If _Option_1.Visible Then _Option_1.Text = dataRow1("T030_A011")
+            If CBool(dataRow1("T030_Y011")) Then _Option_1.Text = dataRow1("T030_A011")
             _Option_2.Visible = dataRow1("T030_Y012")
-            If _Option_2.Visible Then _Option_2.Text = dataRow1("T030_A012")
+            If CBool(dataRow1("T030_Y012")) Then _Option_2.Text = dataRow1("T030_A012")
             _Option_3.Visible = dataRow1("T030_Y013")
-            If _Option_3.Visible Then _Option_3.Text = dataRow1("T030_A013")
+            If CBool(dataRow1("T030_Y013")) Then _Option_3.Text = dataRow1("T030_A013")
         Next
     End Sub
 
