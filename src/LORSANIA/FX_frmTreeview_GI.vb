@@ -246,24 +246,25 @@ Public Class frmTreeview_GI
     ''' <remarks></remarks>
     Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
 
-        ' Rows are fetched through the grid's current row's bound item, so the table row read
-        ' stays the one shown even after the grid is sorted.
         If DataGridView1.CurrentRow Is Nothing Then
             MessageBox.Show("設計書が選択されていません。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
+            ' The row is read through the grid's current row's bound item, so the table row read
+            ' stays the one shown even after the grid is sorted.
+            Dim row As DataRow = CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Row
 
             '階層の時はＯＫを押しても、無効とする。###1014
 
-            If CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Row("Kubun") <> 0 Then
-                If Not CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Row.IsNull("T030_L000") Then
-                    If CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Row("T030_L000") <= 0 Then
+            If row("Kubun") <> 0 Then
+                If Not row.IsNull("T030_L000") Then
+                    If row("T030_L000") <= 0 Then
                         GoTo kaisou
                     End If
                 Else
                     GoTo kaisou
                 End If
 
-                DataID = CInt(CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Row("T030_L000"))
+                DataID = CInt(row("T030_L000"))
                 m_Cancel = True
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
                 ' The layout is saved before closing, so the next opening restores it.
