@@ -586,7 +586,7 @@ Partial Public Class frmTreeviewCals
 
                 ' For search-target keys ("検索対象\name"), the value is stored in both dictionaries
                 ' and the check marks on both menu copies are set. A saved name with no matching
-                ' menu item leaves tms2 or tms4 as Nothing.
+                ' menu item (a field no longer in T_Hanyo) sets no check mark.
                 If InStr(sKey.Key.ToLower, "検索対象\") <> 0 Then
                     If m_dicTVKensaku.ContainsKey(sKey.Key) Then
                         m_dicTVKensaku(sKey.Key) = sKey.Value
@@ -601,17 +601,19 @@ Partial Public Class frmTreeviewCals
                     End If
                     Dim tms1 As ToolStripMenuItem = ContextMenuStripTRVNode.Items("検索対象")
                     Dim tms2 As ToolStripMenuItem = tms1.DropDownItems(Replace(sKey.Key, "検索対象\", ""))
-                    If sKey.Value = "対象" Then
-                        tms2.Checked = True
-                    Else
-                        tms2.Checked = False
-                    End If
-                    Dim tms3 As ToolStripMenuItem = MenuStrip1.Items("検索対象")
-                    Dim tms4 As ToolStripMenuItem = tms3.DropDownItems(Replace(sKey.Key, "検索対象\", ""))
-                    If sKey.Value = "対象" Then
-                        tms4.Checked = True
-                    Else
-                        tms4.Checked = False
+                    If tms2 IsNot Nothing Then
+                        If sKey.Value = "対象" Then
+                            tms2.Checked = True
+                        Else
+                            tms2.Checked = False
+                        End If
+                        Dim tms3 As ToolStripMenuItem = MenuStrip1.Items("検索対象")
+                        Dim tms4 As ToolStripMenuItem = tms3.DropDownItems(Replace(sKey.Key, "検索対象\", ""))
+                        If sKey.Value = "対象" Then
+                            tms4.Checked = True
+                        Else
+                            tms4.Checked = False
+                        End If
                     End If
                 End If
 
@@ -1068,8 +1070,6 @@ Partial Public Class frmTreeviewCals
 
     Private Sub PText1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        Debugger.Break()
-
         ' The slot number is the last six characters of the control name converted to Integer; a
         ' name ending in "000012" gives 12.
         Dim intTemp As Integer = sender.name.Substring(Len(sender.name) - 6)
@@ -1084,14 +1084,13 @@ Partial Public Class frmTreeviewCals
 
 
         skTVCC.getContoRol(intTemp, AYoko, ATate, AHiduke)
+        m_intEventF = 0
 
     End Sub
 
     Private Sub Pbutton1_click(ByVal sender As Object, ByVal e As System.EventArgs)
 
 
-        Debugger.Break()
-
         Dim intTemp As Integer = sender.name.Substring(Len(sender.name) - 6)
         If m_intEventF = 1 Then
             Exit Sub
@@ -1105,11 +1104,11 @@ Partial Public Class frmTreeviewCals
         Dim AYoko, ATate, AHiduke As Integer
 
         skTVCC.getContoRol(intTemp, AYoko, ATate, AHiduke)
+        m_intEventF = 0
 
     End Sub
 
     Private Sub PCheck1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        Debugger.Break()
 
         Dim intTemp As Integer = sender.name.Substring(Len(sender.name) - 6)
 
@@ -1124,6 +1123,7 @@ Partial Public Class frmTreeviewCals
         Dim AYoko, ATate, AHiduke As Integer
 
         skTVCC.getContoRol(intTemp, AYoko, ATate, AHiduke)
+        m_intEventF = 0
 
     End Sub
     ''' <summary>

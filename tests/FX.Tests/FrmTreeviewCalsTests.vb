@@ -44,6 +44,22 @@ Public Class FrmTreeviewCalsTests
     End Sub
 
     <Fact>
+    Public Sub ThumbnailButtonTextAndFirstCheckBoxClicks_LeaveTheTreeChecksWorking()
+        Dim ds As DataSet_FJ = Album()
+        Dialogs.AnswerNext(Of frmTreeviewCals)(Sub(form)
+                                                   For Each name As String In {"Pbutton1", "PText1", "PCheck1"}
+                                                       Dialogs.Raise(form.flpPhoto.Controls.Find(name & "000000", True).Single(), "OnClick", EventArgs.Empty)
+                                                   Next
+                                                   Node(form.TreeView1.Nodes, "土工").Checked = True
+                                                   form.btnClose.PerformClick()
+                                               End Sub)
+
+        Assert.Equal(DialogResult.OK, New frmTreeviewCals().frmTVCals(ds))
+
+        Assert.Single(ds.Table_Photo.Select("Kubun = 1"))
+    End Sub
+
+    <Fact>
     Public Sub FrmTVCals_CancelReturnsCancel()
         Dialogs.AnswerNext(Of frmTreeviewCals)(Sub(form) form.btnCancel.PerformClick())
 
@@ -90,6 +106,24 @@ Public Class FrmTreeviewCalsTests
 
         Assert.EndsWith("土工", visited(0))
         Assert.Equal({visited(0), visited(0) & "\土工", visited(0)}, visited)
+    End Sub
+
+    <Fact>
+    Public Sub SavedSearchFieldNoLongerDefined_TheDialogStillOpensWithTheOtherFieldsChecked()
+        Dim saved As String = Global.My.MySettings.Default.FX_Cal_Prm
+        Global.My.MySettings.Default.FX_Cal_Prm = "検索対象\種別" & vbTab & vbTab & "対象" & vbCrLf & vbTab & vbCrLf & "検索対象\工種" & vbTab & vbTab & "対象"
+        Try
+            Dim checkedField As Boolean
+            Dialogs.AnswerNext(Of frmTreeviewCals)(Sub(form)
+                                                       checkedField = CType(CType(form.MenuStrip1.Items("検索対象"), ToolStripMenuItem).DropDownItems("工種"), ToolStripMenuItem).Checked
+                                                       form.btnCancel.PerformClick()
+                                                   End Sub)
+
+            Assert.Equal(DialogResult.Cancel, New frmTreeviewCals().frmTVCals(Album()))
+            Assert.True(checkedField)
+        Finally
+            Global.My.MySettings.Default.FX_Cal_Prm = saved
+        End Try
     End Sub
 
     <Fact>
