@@ -23,9 +23,10 @@ Partial Public Class skTreeviewClaClass
             Select Case dt.Rows(rCnt)("kubun")
                 Case 0
                     ' Collects every row in the full table whose ParentID is this folder's ID1,
+                    ' other than the folder itself, which can be its own parent (the top row "選択データ"),
                     ' with kubun ascending, and makes them the next level of the recursion.
                     Dim wd = From d In dtOrg _
-                                Where d("ParentID") = id1 _
+                                Where d("ParentID") = id1 And d("ID1") <> id1 _
                                 Order By d("kubun")
                     If wd.Count > 0 Then
                         Dim dtNew As DataTable = wd.CopyToDataTable
