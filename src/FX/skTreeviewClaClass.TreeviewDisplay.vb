@@ -339,14 +339,11 @@ Partial Public Class skTreeviewClaClass
     Private Function sankozuPath(ByRef strFilePath As String) As String
 
         ' When a path holds both "/DRA/" and "/PIC/", the part from "/PIC/" up to "/DRA/" is cut
-        ' out. Then a trailing digit is removed, e.g. "a/PIC/x/DRA/y1" becomes "a/DRA/y".
+        ' out. Then a trailing digit, if any, is removed, e.g. "a/PIC/x/DRA/y1" becomes "a/DRA/y".
         If InStr(strFilePath, "/DRA/") > 0 And InStr(strFilePath, "/PIC/") > 0 Then
             strFilePath = Mid(strFilePath, 1, InStr(strFilePath, "/PIC/") - 1) & Mid(strFilePath, InStr(strFilePath, "/DRA/"))
             If IsNumeric(strFilePath.Substring(Len(strFilePath) - 1, 1)) Then
                 strFilePath = Mid(strFilePath, 1, Len(strFilePath) - 1)
-            Else
-                Stop
-                strFilePath = strFilePath & "XXX"
             End If
         End If
 
